@@ -1,0 +1,33 @@
+Public Class DataLogValue
+
+    Private intDBValue As Short
+
+    Public ReadOnly Property RawValue() As Short
+        Get
+            Return intDBValue
+        End Get
+    End Property
+
+    'Return a decibel value based on the reference figure
+    Default Public ReadOnly Property DBValue(ByVal reference As Integer) As Double
+        Get
+            ' Raw 100, reference 90: 20 + 90 - 17.5 = 92.5, which rounds to even as 92. Raw zero
+            ' gives negative infinity; negative raw gives NaN.
+            Return Math.Round((Math.Log10(Convert.ToDouble(intDBValue)) * 10) + reference - 17.5, 0)
+        End Get
+    End Property
+
+    'Return just the raw value as a string
+    Public Overrides Function ToString() As String
+        Dim strDBValue As String = intDBValue.ToString
+        Return strDBValue
+    End Function
+
+    Public Sub New(ByVal dbValue As Short)
+        MyBase.New()
+
+        intDBValue = dbValue
+
+    End Sub
+
+End Class
