@@ -1,7 +1,7 @@
 Option Explicit On 
 Imports Dundas.Charting.WinControl
 
-Partial Class FormGraph
+Partial Public Class FormGraph
 
     ''' <summary>
     ''' Creates an empty Graph before InitText, since InitText ends by drawing the chart from
