@@ -642,11 +642,14 @@ Partial Public Class FormGraph
         SetMenuCheckMarks()
     End Sub
 
-    Private Sub FormGraph_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter
+    Private Sub FormGraph_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter, MyBase.Activated
         ' Opens the selector on first entry; SelectorActive keeps later entries from stacking more
-        ' selectors.
+        ' selectors. Mono raises Activated, not Enter, for an MDI child, and keeps no MDI child
+        ' topmost, so the open selector is brought back in front once this window is on top.
         If Not SelectorActive Then
             showSelector()
+        Else
+            BeginInvoke(New MethodInvoker(AddressOf objFormGraphSelector.BringToFront))
         End If
     End Sub
 
