@@ -192,9 +192,22 @@ Namespace Global.Dundas.Charting.WinControl
         Public ChartAreas As New NamedCollection(Of ChartArea)
         Public Legends As New NamedCollection(Of Legend)
         Public Series As New NamedCollection(Of Series)
-        Public Title As String = ""
         Public TitleFont As Font
         Public ReadOnly Printing As PrintingManager
+        Private strTitle As String = ""
+
+        ''' <summary>
+        ''' FormGraph sets the title each time it rebinds the series, so the chart repaints then.
+        ''' </summary>
+        Public Property Title() As String
+            Get
+                Return strTitle
+            End Get
+            Set(ByVal Value As String)
+                strTitle = Value
+                Invalidate()
+            End Set
+        End Property
 
         Public Sub New()
             Printing = New PrintingManager(Me)

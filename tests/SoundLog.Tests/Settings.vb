@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Gives the tests a settings store of their own: the program's defaults installed in a new
 ''' folder that MONO_REGISTRY_PATH names, before SoundLog first opens it, with the datalog and
-''' graph folders in that folder too. All tests share it and run one at a time.
+''' graph folders in that folder too. All tests share it and run one at a time; an exception
+''' inside a window's handler reaches the test instead of a dialog.
 ''' </summary>
 Public Class SettingsFixture
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "soundlog-tests-" & Guid.NewGuid().ToString("N"))
@@ -16,6 +17,7 @@ Public Class SettingsFixture
         Directory.CreateDirectory(Path.Combine(Folder, "DataLog"))
         Directory.CreateDirectory(Path.Combine(Folder, "Graph"))
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Folder, "registry"))
+        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
     End Sub
 End Class
 
@@ -23,3 +25,43 @@ End Class
 Public Class SettingsCollection
     Implements ICollectionFixture(Of SettingsFixture)
 End Class
+
+Public Module Helpers
+    ''' <summary>
+    ''' Runs open, which shows a modal window of type T, and once that window is up runs steps on it;
+    ''' the steps end by closing it. Fails when no such window came up.
+    ''' </summary>
+    Public Sub Drive(Of T As Form)(ByVal open As Action, ByVal steps As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        Dim failure As Exception = Nothing
+        Dim shown As Boolean = False
+        AddHandler timer.Tick, Sub()
+                                   Dim window As T = Application.OpenForms.OfType(Of T)().LastOrDefault()
+                                   If window Is Nothing OrElse Not window.Visible Then Return
+                                   timer.Stop()
+                                   shown = True
+                                   Try
+                                       steps(window)
+                                   Catch ex As Exception
+                                       failure = ex
+                                       window.Close()
+                                   End Try
+                               End Sub
+        timer.Start()
+        open()
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, failure)
+        Assert.True(shown, GetType(T).Name & " did not come up")
+    End Sub
+
+    ''' <summary>
+    ''' A datalog file of the given raw readings, written as the log wizard writes it.
+    ''' </summary>
+    Public Function WriteDataLog(ByVal folder As String, ByVal area As String, ByVal lastReading As Date, ByVal reference As Integer, ByVal ParamArray raw() As String) As String
+        Dim log As New DataLog(area, lastReading.AddMinutes(-5 * (raw.Length - 1)), lastReading, reference)
+        log.LoadValues(raw)
+        Dim file As String = Path.Combine(folder, area & ".sld")
+        log.SaveFile(file)
+        Return file
+    End Function
+End Module

@@ -15,4 +15,24 @@ Public Class StartTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub StartupHelpStepsOpenTheirWindowsAndItsCheckBoxStoresTheSetting()
+        FormMain.SoundLog.RegShowStartupHelp = True
+        Dim main As New FormMain
+        Dim help As New FormStartup(main)
+        help.Show()
+        Assert.True(help.CheckBoxStartup.Checked)
+
+        help.CheckBoxStartup.Checked = False
+        Assert.False(FormMain.SoundLog.RegShowStartupHelp)
+        help.CheckBoxStartup.Checked = True
+        Assert.True(FormMain.SoundLog.RegShowStartupHelp)
+
+        ' Each step opens its window modally; the window is found open and cancelled.
+        Drive(Of FormLogWizard)(AddressOf help.ButtonStep1.PerformClick, Sub(w) w.ButtonCancel1.PerformClick())
+        Drive(Of FormGraphWizard)(AddressOf help.ButtonStep2.PerformClick, Sub(w) w.ButtonCancel2.PerformClick())
+        Drive(Of FormOption)(AddressOf help.ButtonStep3.PerformClick, Sub(w) w.ButtonCancel.PerformClick())
+        help.Close()
+    End Sub
+
 End Class

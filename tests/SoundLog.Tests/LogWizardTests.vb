@@ -1,0 +1,58 @@
+<Collection("Settings")>
+Public Class LogWizardTests
+    Private ReadOnly objSettings As SettingsFixture
+
+    Public Sub New(ByVal settings As SettingsFixture)
+        objSettings = settings
+    End Sub
+
+    <Fact>
+    Public Sub LogWizardReadsTheMeterAndSavesTheDataLog()
+        ' What the meter sends on COM 1: the count, then one raw reading a line.
+        Dim device As String = Path.Combine(objSettings.Folder, "com1.txt")
+        File.WriteAllText(device, "3" & vbCrLf & "6" & vbCrLf & "56" & vbCrLf & "100" & vbCrLf)
+        Environment.SetEnvironmentVariable("MSCOMM_COM1", device)
+        FormMain.SoundLog.RegComPort = 1
+        Dim main As New FormMain
+        Dim saved As String = Nothing
+
+        Drive(Of FormLogWizard)(AddressOf main.loadData,
+            Sub(w)
+                w.ButtonLoad.PerformClick()
+                Assert.Equal(3, w.ProgressBarLoaded.Value)
+                Assert.True(w.ButtonNext1.Enabled)
+                Assert.False(w.ButtonLoad.Enabled)
+                w.ButtonNext1.PerformClick()
+                w.TexTArea.Text = "Vej"
+                w.DateTimePickerDay.Value = New Date(2026, 3, 2)
+                ' Snaps down to the five-minute step, since the proposed end lies later.
+                w.DateTimePickerHour.Value = New Date(2026, 3, 2, 10, 7, 0)
+                Assert.Equal(New Date(2026, 3, 2, 10, 5, 0), w.DateTimePickerHour.Value)
+                w.ComboBoxReference.SelectedItem = "70"
+                w.ButtonNext2.PerformClick()
+                saved = w.TextFileName.Text
+                Assert.Equal(FormMain.SoundLog.RegDatalogPath & "\Vej2026_03_02_10.sld", saved)
+                Assert.True(w.ButtonFinish.Enabled)
+                w.ButtonFinish.PerformClick()
+            End Sub)
+
+        Dim log As New DataLog
+        log.LoadFile(saved)
+        Assert.Equal("Vej", log.Area)
+        Assert.Equal(New Date(2026, 3, 2, 10, 5, 0), log.EndPeriod)
+        Assert.Equal(New Date(2026, 3, 2, 9, 55, 0), log.StartPeriod)
+        Assert.Equal(70, log.Reference)
+        Assert.Equal(New Single() {60, 70, 72}, log.dBValueList)
+    End Sub
+
+    <Fact>
+    Public Sub DecibelValuesFollowTheChosenReference()
+        Dim log As New DataLog
+        log.LoadValues(New String() {"100", "3162"})
+        log.setReference("90")
+        Assert.Equal(New Single() {92, 107}, log.dBValueList)
+        log.setReference("70")
+        Assert.Equal(New Single() {72, 87}, log.dBValueList)
+    End Sub
+
+End Class
