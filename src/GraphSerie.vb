@@ -268,7 +268,7 @@ Public Class GraphSerie
         For i = 0 To Me.xSerie.Length - 1
             If startOfNextSerie.graphDate > Me.xSerie(i) Then 'while the date is less than the specified measuring dates
                 'When startOfNextValue is > xSerie() then there is a new xvalue and the current is plotted
-                If startOfNextValue.graphDate > Me.xSerie(i) And Me.xSerie.Length - 1 <> i Then
+                If startOfNextValue.graphDate > Me.xSerie(i) Then
 
                     tempValue.add(CDbl(ySerie(i)))
                 Else
@@ -298,6 +298,7 @@ Public Class GraphSerie
 
                 ' Both boundaries restart from reading i, which opens the next serie.
                 calcDates(i, Me.arrXSerie(i), startOfNextSerie, startOfNextValue, zoomlevel, False)
+                tempValue.add(CDbl(ySerie(i)))
 
                 retYSerie.Clear()
                 retXSerie.Clear()
@@ -305,7 +306,7 @@ Public Class GraphSerie
         Next
 
         'Add last value
-        If split = True And tempValue.calc > 0 Then
+        If tempValue.calc > 0 Then
             retYSerie.Add(tempValue.calc)
             tempValue.clear()
             retXSerie.Add(startOfNextValue.trunc(zoomlevel))

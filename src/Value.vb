@@ -14,7 +14,7 @@ Public Class Value
 	Protected dValue As Double
 	Public Sub New()
 	End Sub
-	Public Sub clear()
+	Public Overridable Sub clear()
 		Me.intCount = 0
 		Me.dValue = 0
 	End Sub
@@ -64,6 +64,10 @@ Public Class back
 
 	Public Sub New()
 		MyBase.New()
+	End Sub
+	Public Overrides Sub clear()
+		MyBase.clear()
+		arrValue.Clear()
 	End Sub
 	Public Overrides Sub [add](ByVal value As Double)
 		arrValue.Add(value)
