@@ -1,0 +1,109 @@
+Imports System.Reflection
+Imports Dundas.Charting.WinControl
+
+<Collection("Settings")>
+Public Class GraphTests
+    Private ReadOnly objSettings As SettingsFixture
+
+    Public Sub New(ByVal settings As SettingsFixture)
+        objSettings = settings
+    End Sub
+
+    ''' <summary>
+    ''' A new datalog folder, set as the DataLog folder, holding Nord (60 and 70 dB) and Syd (70 and
+    ''' 72 dB), both read Monday 2 March 2026 at 10:50 and 10:55 with reference 70.
+    ''' </summary>
+    Private Function TwoDataLogs() As String
+        Dim folder As String = Path.Combine(objSettings.Folder, Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        WriteDataLog(folder, "Nord", New Date(2026, 3, 2, 10, 55, 0), 70, "6", "56")
+        WriteDataLog(folder, "Syd", New Date(2026, 3, 2, 10, 55, 0), 70, "56", "100")
+        FormMain.SoundLog.RegDatalogPath = folder
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' The main window's New graph, through the wizard over both datalogs.
+    ''' </summary>
+    Private Function NewGraph(ByVal main As FormMain, ByVal compare As Boolean) As FormGraph
+        Drive(Of FormGraphWizard)(AddressOf main.addGraph,
+            Sub(w)
+                Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, w.CheckedListSelectedFiles.Items.Cast(Of Object)().ToArray())
+                w.CheckedListSelectedFiles.SetItemChecked(0, True)
+                w.CheckedListSelectedFiles.SetItemChecked(1, True)
+                w.ButtonNext2.PerformClick()
+                Assert.Equal(2, w.CheckedListSelectedSeries.CheckedItems.Count)
+                Assert.Equal("Nord", w.TextBoxGraphName.Text)
+                w.CheckBoxCompareHours.Checked = compare
+                w.ButtonFinish.PerformClick()
+            End Sub)
+        Return main.MdiChildren.OfType(Of FormGraph)().Last()
+    End Function
+
+    Private Shared Function Values(ByVal chart As Chart) As Double()()
+        Return chart.Series.Select(Function(s) s.Points.Select(Function(p) p.YValues(0)).ToArray()).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub NewGraphBuildsTheSeriesThatTheGraphWindowCharts()
+        TwoDataLogs()
+        Dim main As New FormMain
+        main.Show()
+        Dim window As FormGraph = NewGraph(main, False)
+        Assert.Equal("Nord", window.Graph.Name)
+        Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, window.Graph.SelectedFiles.ToArray())
+        Assert.Equal(Graph.ZoomLevel.Minutes, window.Graph.DisplayLevel)
+        Assert.Equal(New Double()() {New Double() {60, 70}, New Double() {70, 72}}, Values(window.ChartSound))
+
+        window.MenuItemShowHours.PerformClick()
+        Assert.Equal(Graph.GraphType.AvgGraph, window.Graph.DisplayType)
+        Assert.Equal(New Double()() {New Double() {67}, New Double() {71}}, Values(window.ChartSound))
+        Assert.Equal(New Date(2026, 3, 2, 10, 0, 0).ToOADate(), window.ChartSound.Series(0).Points(0).XValue)
+        Assert.Equal(50, window.ChartSound.ChartAreas(0).AxisY.Minimum)
+        Assert.Equal(100, window.ChartSound.ChartAreas(0).AxisY.Maximum)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SelectorAndMenusSwitchTheViewAndTheGraphSeriesMenuReopensTheWizard()
+        TwoDataLogs()
+        Dim main As New FormMain
+        main.Show()
+        Dim window As FormGraph = NewGraph(main, False)
+        Application.DoEvents()
+        Dim selector As FormGraphSelector = main.MdiChildren.OfType(Of FormGraphSelector)().Single()
+
+        ' Days, background, then compare: the series are built again, split by day.
+        PressSelector(selector, selector.ToolBarButtonDayBack)
+        Assert.Equal(Graph.ZoomLevel.Days, window.Graph.DisplayLevel)
+        Assert.Equal(Graph.GraphType.BackgroundGraph, window.Graph.DisplayType)
+        Assert.True(window.MenuItemShowDays.Checked)
+        Assert.Equal(New Double()() {New Double() {60}, New Double() {70}}, Values(window.ChartSound))
+        selector.ToolBarButtonCompare.Pushed = True
+        PressSelector(selector, selector.ToolBarButtonCompare)
+        Assert.True(window.Graph.CompareHours AndAlso window.Graph.CompareDays AndAlso window.Graph.CompareWeeks)
+        Assert.Equal(2 * 2 * 3 + 2, window.Graph.SerieList.Length)
+
+        window.MenuItemShowAvgGraph.PerformClick()
+        Assert.Equal(New Double()() {New Double() {67}, New Double() {71}}, Values(window.ChartSound))
+
+        Drive(Of FormGraphWizard)(AddressOf window.MenuItemGraphSeries.PerformClick,
+            Sub(w)
+                Assert.Equal(3, w.TabControlWizard.SelectedIndex)
+                Assert.Equal(2, w.CheckedListSelectedFiles.CheckedItems.Count)
+                Assert.Equal("Nord", w.TextBoxGraphName.Text)
+                w.CheckedListSelectedSeries.SetItemChecked(1, False)
+                w.ButtonFinish.PerformClick()
+            End Sub)
+        Assert.Equal(New Double()() {New Double() {67}}, Values(window.ChartSound))
+
+        window.Close()
+        Assert.Empty(main.MdiChildren.OfType(Of FormGraphSelector)())
+        main.Close()
+    End Sub
+
+    Private Shared Sub PressSelector(ByVal selector As FormGraphSelector, ByVal button As ToolBarButton)
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(selector.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(button)})
+    End Sub
+
+End Class
