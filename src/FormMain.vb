@@ -103,7 +103,8 @@ Partial Public Class FormMain
         Dim proc As New System.Diagnostics.Process
         ' The path is plain concatenation, so RegHomePath needs a trailing separator. Locale
         ' "da-DK" gives "manual.da-DK.pdf".
-        System.Diagnostics.Process.Start(SoundLog.RegHomePath & "manual." & SoundLog.RegLocale & ".pdf")
+        ' Mono cannot open a document by itself, so the desktop's xdg-open opens it.
+        System.Diagnostics.Process.Start("xdg-open", """" & SoundLog.RegHomePath & "manual." & SoundLog.RegLocale & ".pdf""")
     End Sub
 
     Public Sub showOptionDialog(ByVal onlyDir As Boolean, ByVal onlyFilter As Boolean)
@@ -165,6 +166,6 @@ Partial Public Class FormMain
 
     Private Sub MenuItemUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUpdates.Click
         Dim proc As New System.Diagnostics.Process
-        System.Diagnostics.Process.Start("http://www.vendor-downloads.example/SoundLog/Downloads.htm")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-downloads.example/SoundLog/Downloads.htm")
     End Sub
 End Class

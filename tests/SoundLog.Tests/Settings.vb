@@ -12,7 +12,7 @@ Public Class SettingsFixture
         For Each source As String In Directory.GetFiles(Path.Combine(bin, "Settings"), "values.xml", SearchOption.AllDirectories)
             Dim target As String = Path.Combine(Folder, "registry", source.Substring(Path.Combine(bin, "Settings").Length + 1))
             Directory.CreateDirectory(Path.GetDirectoryName(target))
-            File.WriteAllText(target, File.ReadAllText(source).Replace("@HOME@", bin).Replace("@DATA@", Folder))
+            File.WriteAllText(target, File.ReadAllText(source).Replace("@HOME@", bin.TrimEnd("/"c) & "/").Replace("@DATA@", Folder))
         Next
         Directory.CreateDirectory(Path.Combine(Folder, "DataLog"))
         Directory.CreateDirectory(Path.Combine(Folder, "Graph"))
