@@ -62,7 +62,14 @@ Partial Public Class FormMain
         OpenFileDialogGraph.FileName = ""
         OpenFileDialogGraph.AddExtension = True
         If OpenFileDialogGraph.ShowDialog() = DialogResult.OK Then
-            Dim objChild As New FormGraph(OpenFileDialogGraph.FileName)
+            Dim objChild As FormGraph
+            ' A file that is no graph opens no window; its message is shown, as the graph wizard does.
+            Try
+                objChild = New FormGraph(OpenFileDialogGraph.FileName)
+            Catch ex As System.IO.FileLoadException
+                MessageBox.Show(ex.Message, "Filvalidering")
+                Exit Sub
+            End Try
             objChild.MdiParent = Me
             objChild.Text = "Ny målegraf"
             objChild.Show()
