@@ -15,7 +15,8 @@ Friend Class BrowseForFoldersDialog
 		Inherits FolderNameEditor
 
 		' This class inherits FolderNameEditor so that you can access the
-		' nested FolderBrowser class.
+		' nested FolderBrowser class. Mono leaves that class unimplemented, so
+		' FolderBrowserDialog does its work here.
 
 		Private parent As BrowseForFoldersDialog
 
@@ -24,7 +25,7 @@ Friend Class BrowseForFoldersDialog
 		End Sub
 
 		Public Shadows Function ShowDialog() As DialogResult
-			Dim fb As New FolderNameEditor.FolderBrowser()
+			Dim fb As New FolderBrowserDialog()
 			' Only the description is passed on; a Path set beforehand does not choose the
 			' starting folder.
 			fb.Description = Me.parent.m_Description
@@ -32,7 +33,7 @@ Friend Class BrowseForFoldersDialog
 			Dim dr As DialogResult = fb.ShowDialog()
 			If dr = DialogResult.OK Then
 				' Path changes only on OK; after Cancel it keeps its earlier value.
-				Me.parent.m_Path = fb.DirectoryPath
+				Me.parent.m_Path = fb.SelectedPath
 			End If
 
 			Return dr
