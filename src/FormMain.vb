@@ -166,8 +166,9 @@ Partial Public Class FormMain
 
         For intCount = 0 To objChildFormList.Count - 1
             ' The call is late bound on an ArrayList item, so every form added to the list must
-            ' have a public InitText, or this throws at run time.
-            objChildFormList(intCount).InitText()
+            ' have a public InitText, or this throws at run time. Windows closed since stay in the
+            ' list and are passed over.
+            If Not objChildFormList(intCount).IsDisposed Then objChildFormList(intCount).InitText()
         Next
     End Sub
 

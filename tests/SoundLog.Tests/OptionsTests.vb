@@ -54,6 +54,9 @@ Public Class OptionsTests
         FormMain.SoundLog.RegShowStartupHelp = False
         Dim main As New FormMain
         main.Show()
+        ' A window closed before the change stays behind.
+        main.showStartupHelp()
+        main.MdiChildren.OfType(Of FormStartup)().Single().Close()
         main.showStartupHelp()
         Dim help As FormStartup = main.MdiChildren.OfType(Of FormStartup)().Single()
         For Each language As String() In New String()() {New String() {"sv-SE", "&Arkiv", "Kom igång"}, New String() {"de-DE", "&Datei", "Erste Schritte"}, New String() {"en-US", "&File", "Getting started"}, New String() {"da-DK", "&Filer", "Kom godt i gang"}}
