@@ -29,12 +29,23 @@ Public Class GraphTests
         Drive(Of FormGraphWizard)(AddressOf main.addGraph,
             Sub(w)
                 Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, w.CheckedListSelectedFiles.Items.Cast(Of Object)().ToArray())
+                ' Without a checked file the wizard says so and stays.
+                Drive(Of Form)(AddressOf w.ButtonNext2.PerformClick, Sub(message) message.Close())
+                Assert.Equal(2, w.TabControlWizard.SelectedIndex)
                 w.CheckedListSelectedFiles.SetItemChecked(0, True)
                 w.CheckedListSelectedFiles.SetItemChecked(1, True)
                 w.ButtonNext2.PerformClick()
                 Assert.Equal(2, w.CheckedListSelectedSeries.CheckedItems.Count)
                 Assert.Equal("Nord", w.TextBoxGraphName.Text)
                 w.CheckBoxCompareHours.Checked = compare
+                ' A Tuesday window, which leaves these Monday readings alone.
+                Drive(Of FormFilter)(AddressOf w.ButtonFilter.PerformClick,
+                    Sub(f)
+                        f.CheckBox2.Checked = True
+                        f.NumericUpDownFrom2.Value = 8
+                        f.NumericUpDownTo2.Value = 17
+                        f.ButtonOk.PerformClick()
+                    End Sub)
                 w.ButtonFinish.PerformClick()
             End Sub)
         Return main.MdiChildren.OfType(Of FormGraph)().Last()
@@ -52,6 +63,7 @@ Public Class GraphTests
         Dim window As FormGraph = NewGraph(main, False)
         Assert.Equal("Nord", window.Graph.Name)
         Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, window.Graph.SelectedFiles.ToArray())
+        Assert.Equal(New String() {"2;8;17"}, window.Graph.GraphFilter.Filter.Cast(Of Filter)().Select(Function(f) f.getString()).ToArray())
         Assert.Equal(Graph.ZoomLevel.Minutes, window.Graph.DisplayLevel)
         Assert.Equal(New Double()() {New Double() {60, 70}, New Double() {70, 72}}, Values(window.ChartSound))
 

@@ -32,7 +32,9 @@ Public Class LogWizardTests
                 w.ButtonNext2.PerformClick()
                 saved = w.TextFileName.Text
                 Assert.Equal(FormMain.SoundLog.RegDatalogPath & "\Vej2026_03_02_10.sld", saved)
-                Assert.True(w.ButtonFinish.Enabled)
+                w.TextFileName.Text = ""
+                Assert.False(w.ButtonFinish.Enabled)
+                w.TextFileName.Text = saved
                 w.ButtonFinish.PerformClick()
             End Sub)
 
@@ -43,6 +45,31 @@ Public Class LogWizardTests
         Assert.Equal(New Date(2026, 3, 2, 9, 55, 0), log.StartPeriod)
         Assert.Equal(70, log.Reference)
         Assert.Equal(New Single() {60, 70, 72}, log.dBValueList)
+    End Sub
+
+    <Fact>
+    Public Sub CancelStopsAReadThatWaitsForTheMeter()
+        ' The meter announces five readings and sends two.
+        Dim device As String = Path.Combine(objSettings.Folder, "com2.txt")
+        File.WriteAllText(device, "5" & vbCrLf & "6" & vbCrLf & "56" & vbCrLf)
+        Environment.SetEnvironmentVariable("MSCOMM_COM2", device)
+        FormMain.SoundLog.RegComPort = 2
+        Dim main As New FormMain
+        Dim started As Date = Now
+        Drive(Of FormLogWizard)(AddressOf main.loadData,
+            Sub(w)
+                Dim cancel As New Timer With {.Interval = 300}
+                AddHandler cancel.Tick, Sub()
+                                            cancel.Stop()
+                                            Assert.Equal(2, w.ProgressBarLoaded.Value)
+                                            w.ButtonCancel1.PerformClick()
+                                        End Sub
+                cancel.Start()
+                w.ButtonLoad.PerformClick()
+                Assert.False(w.comDevice.PortOpen)
+            End Sub)
+        Assert.True((Now - started).TotalSeconds < 5)
+        FormMain.SoundLog.RegComPort = 1
     End Sub
 
     <Fact>

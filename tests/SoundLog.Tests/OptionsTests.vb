@@ -47,6 +47,8 @@ Public Class OptionsTests
         Assert.True(filter.FullWeekSet)
         Assert.Equal(New String() {"2;9;20"}, filter.Filter.Cast(Of Filter)().Select(Function(f) f.getString()).ToArray())
         FormMain.SoundLog.RegLocale = "da-DK"
+        FormMain.SoundLog.RegFullWeekFilter = False
+        FormMain.SoundLog.RegHoursFilter = New ArrayList
     End Sub
 
     <Fact>
