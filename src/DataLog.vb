@@ -93,7 +93,7 @@ Public Class DataLog
             boReading = True
             Do While boReading AndAlso arrValues.Count <> intCount AndAlso (Now - dateLastData).TotalSeconds < READ_TIMEOUT
                 Dim strInput As String = objDevice.Input
-                If strInput.Length > 0 Then dateLastData = Now
+                If strInput.Length > 0 Then dateLastData = Now Else Threading.Thread.Sleep(20)
                 strBuffer &= strInput
                 Dim intEnd As Integer = strBuffer.IndexOf(vbLf)
                 Do While intEnd >= 0 AndAlso arrValues.Count <> intCount
