@@ -8,33 +8,19 @@ Imports System.Drawing.Printing
 Namespace Global.Dundas.Charting.WinControl
 
     Public Enum DateTimeIntervalType
-        Auto
         Number
-        Years
-        Months
-        Weeks
-        Days
-        Hours
         Minutes
-        Seconds
-        Milliseconds
-        NotSet
+        Hours
+        Days
     End Enum
 
     Public Enum ChartDashStyle
-        NotSet
-        Dash
-        DashDot
-        DashDotDot
-        Dot
         Solid
+        Dot
     End Enum
 
     Public Enum ScrollBarButtonStyle
-        None = 0
-        SmallScroll = 1
-        ResetZoom = 2
-        All = 3
+        SmallScroll
     End Enum
 
     Public Class ElementPosition
@@ -47,10 +33,6 @@ Namespace Global.Dundas.Charting.WinControl
         Public IntervalType, IntervalOffsetType As DateTimeIntervalType
         Public LineStyle As ChartDashStyle = ChartDashStyle.Solid
         Public LineColor As Color = Color.Black
-    End Class
-
-    Public Class TickMark
-        Inherits Grid
     End Class
 
     Public Class LabelStyle
@@ -73,14 +55,14 @@ Namespace Global.Dundas.Charting.WinControl
     End Class
 
     Public Class AxisScrollBar
-        Public Buttons As ScrollBarButtonStyle = ScrollBarButtonStyle.All
+        Public Buttons As ScrollBarButtonStyle
     End Class
 
     Public Class Axis
         Public LabelStyle As New LabelStyle
         Public MajorGrid As New Grid
         Public MinorGrid As New Grid
-        Public MajorTickMark As New TickMark
+        Public MajorTickMark As New Grid
         Public View As New AxisView
         Public ScrollBar As New AxisScrollBar
         Public Title As String = ""
@@ -94,7 +76,7 @@ Namespace Global.Dundas.Charting.WinControl
     Public Class Cursor
         Public UserEnabled, UserSelection As Boolean
         Public Interval As Double = 1
-        Public IntervalType As DateTimeIntervalType = DateTimeIntervalType.Auto
+        Public IntervalType As DateTimeIntervalType
     End Class
 
     Public Class ChartArea
@@ -150,10 +132,6 @@ Namespace Global.Dundas.Charting.WinControl
         Public Points As New DataPointCollection
     End Class
 
-    Public Class NamedCollection(Of T)
-        Inherits List(Of T)
-    End Class
-
     Public Class PrintingManager
         Private objChart As Chart
         Public PrintDocument As New PrintDocument
@@ -189,9 +167,9 @@ Namespace Global.Dundas.Charting.WinControl
         Inherits Control
         Implements ISupportInitialize
 
-        Public ChartAreas As New NamedCollection(Of ChartArea)
-        Public Legends As New NamedCollection(Of Legend)
-        Public Series As New NamedCollection(Of Series)
+        Public ChartAreas As New List(Of ChartArea)
+        Public Legends As New List(Of Legend)
+        Public Series As New List(Of Series)
         Public TitleFont As Font
         Public ReadOnly Printing As PrintingManager
         Private strTitle As String = ""
