@@ -85,15 +85,17 @@ Public Class GraphTests
         Application.DoEvents()
         Dim selector As FormGraphSelector = main.MdiChildren.OfType(Of FormGraphSelector)().Single()
 
-        ' Days, background, then compare: the series are built again, split by day.
+        ' Days, background, then compare: the series are built again.
         PressSelector(selector, selector.ToolBarButtonDayBack)
         Assert.Equal(Graph.ZoomLevel.Days, window.Graph.DisplayLevel)
         Assert.Equal(Graph.GraphType.BackgroundGraph, window.Graph.DisplayType)
         Assert.True(window.MenuItemShowDays.Checked)
         Assert.Equal(New Double()() {New Double() {60}, New Double() {70}}, Values(window.ChartSound))
+        Dim built As Object = window.Graph.GraphSeries(0)
         selector.ToolBarButtonCompare.Pushed = True
         PressSelector(selector, selector.ToolBarButtonCompare)
         Assert.True(window.Graph.CompareHours AndAlso window.Graph.CompareDays AndAlso window.Graph.CompareWeeks)
+        Assert.NotSame(built, window.Graph.GraphSeries(0))
         Assert.Equal(2 * 2 * 3 + 2, window.Graph.SerieList.Length)
 
         window.MenuItemShowAvgGraph.PerformClick()
