@@ -6,13 +6,20 @@ Public Class LogWizardTests
         objSettings = settings
     End Sub
 
+    ''' <summary>
+    ''' The meter on this COM port, which the settings name, sends these lines.
+    ''' </summary>
+    Private Sub Meter(ByVal port As Short, ByVal ParamArray lines() As String)
+        Dim device As String = Path.Combine(objSettings.Folder, "com" & port & ".txt")
+        File.WriteAllText(device, String.Join(vbCrLf, lines) & vbCrLf)
+        Environment.SetEnvironmentVariable("MSCOMM_COM" & port, device)
+        FormMain.SoundLog.RegComPort = port
+    End Sub
+
     <Fact>
     Public Sub LogWizardReadsTheMeterAndSavesTheDataLog()
-        ' What the meter sends on COM 1: the count, then one raw reading a line.
-        Dim device As String = Path.Combine(objSettings.Folder, "com1.txt")
-        File.WriteAllText(device, "3" & vbCrLf & "6" & vbCrLf & "56" & vbCrLf & "100" & vbCrLf)
-        Environment.SetEnvironmentVariable("MSCOMM_COM1", device)
-        FormMain.SoundLog.RegComPort = 1
+        ' The count, then one raw reading a line.
+        Meter(1, "3", "6", "56", "100")
         Dim main As New FormMain
         Dim saved As String = Nothing
 
@@ -50,10 +57,7 @@ Public Class LogWizardTests
     <Fact>
     Public Sub CancelStopsAReadThatWaitsForTheMeter()
         ' The meter announces five readings and sends two.
-        Dim device As String = Path.Combine(objSettings.Folder, "com2.txt")
-        File.WriteAllText(device, "5" & vbCrLf & "6" & vbCrLf & "56" & vbCrLf)
-        Environment.SetEnvironmentVariable("MSCOMM_COM2", device)
-        FormMain.SoundLog.RegComPort = 2
+        Meter(2, "5", "6", "56")
         Dim main As New FormMain
         Dim started As Date = Now
         Drive(Of FormLogWizard)(AddressOf main.loadData,
