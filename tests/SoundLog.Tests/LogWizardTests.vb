@@ -62,8 +62,9 @@ Public Class LogWizardTests
         Dim started As Date = Now
         Drive(Of FormLogWizard)(AddressOf main.loadData,
             Sub(w)
-                Dim cancel As New Timer With {.Interval = 300}
+                Dim cancel As New Timer With {.Interval = 100}
                 AddHandler cancel.Tick, Sub()
+                                            If w.ProgressBarLoaded.Value < 2 AndAlso (Now - started).TotalSeconds < 3 Then Return
                                             cancel.Stop()
                                             Assert.Equal(2, w.ProgressBarLoaded.Value)
                                             w.ButtonCancel1.PerformClick()

@@ -104,13 +104,14 @@ Public Class OptionsTests
         Do Until File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = 5 OrElse Now > deadline
             Threading.Thread.Sleep(100)
         Loop
+        ' The openers run side by side, so they may note their files in any order.
         Dim lines() As String = File.ReadAllLines(opened)
         Assert.Equal(5, lines.Length)
-        For Each manual As String In lines.Take(4)
-            Assert.Matches("manual\.[a-z]{2}-[A-Z]{2}\.pdf$", manual)
+        Dim manuals() As String = lines.Where(Function(line) Not line.StartsWith("http://")).OrderBy(Function(line) line).ToArray()
+        Assert.Equal({"manual.da-DK.pdf", "manual.de-DE.pdf", "manual.en-US.pdf", "manual.sv-SE.pdf"}, manuals.Select(Function(manual) Path.GetFileName(manual)))
+        For Each manual As String In manuals
             Assert.True(File.Exists(manual), manual)
         Next
-        Assert.StartsWith("http://", lines(4))
 
         main.Show()
         main.MenuItemExit.PerformClick()
