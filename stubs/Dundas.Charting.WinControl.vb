@@ -142,14 +142,34 @@ Namespace Global.Dundas.Charting.WinControl
         End Sub
 
         Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-            objChart.Draw(e.Graphics, e.MarginBounds)
+            ' Mono's printer places text in points, not in the page's hundredths of an inch: the chart is drawn on a picture first.
+            Using picture As New Bitmap(e.MarginBounds.Width, e.MarginBounds.Height)
+                Using g As Graphics = Graphics.FromImage(picture)
+                    g.Clear(Color.White)
+                    objChart.Draw(g, New Rectangle(Point.Empty, picture.Size))
+                End Using
+                e.Graphics.DrawImage(picture, e.MarginBounds)
+            End Using
         End Sub
 
         Public Sub PrintPreview()
+            ' Mono previews every page in its paper's portrait size and leaves its preview controller on the document:
+            ' a landscape page is previewed on the paper turned, and the page and the controller are put back after.
+            Dim settings As PageSettings = PrintDocument.DefaultPageSettings
+            Dim paper As PaperSize = settings.PaperSize
+            Dim landscape As Boolean = settings.Landscape
+            Dim controller As PrintController = PrintDocument.PrintController
+            If landscape Then
+                settings.PaperSize = New PaperSize(paper.PaperName, paper.Height, paper.Width)
+                settings.Landscape = False
+            End If
             Using dialog As New PrintPreviewDialog
                 dialog.Document = PrintDocument
                 dialog.ShowDialog()
             End Using
+            settings.PaperSize = paper
+            settings.Landscape = landscape
+            PrintDocument.PrintController = controller
         End Sub
 
         Public Sub Print(ByVal showPrintDialog As Boolean)
