@@ -41,6 +41,7 @@ Public Class GraphTests
                 ' A Tuesday window, which leaves these Monday readings alone.
                 Drive(Of FormFilter)(AddressOf w.ButtonFilter.PerformClick,
                     Sub(f)
+                        Assert.False(f.NumericUpDownFrom2.Enabled)
                         f.CheckBox2.Checked = True
                         f.NumericUpDownFrom2.Value = 8
                         f.NumericUpDownTo2.Value = 17
