@@ -156,10 +156,10 @@ Namespace Global.Dundas.Charting.WinControl
             ' Mono previews every page in its paper's portrait size and leaves its preview controller on the document:
             ' a landscape page is previewed on the paper turned, and the page and the controller are put back after.
             Dim settings As PageSettings = PrintDocument.DefaultPageSettings
-            Dim paper As PaperSize = settings.PaperSize
-            Dim landscape As Boolean = settings.Landscape
+            Dim paper As PaperSize = Nothing
             Dim controller As PrintController = PrintDocument.PrintController
-            If landscape Then
+            If PrintDocument.PrinterSettings.IsValid AndAlso settings.Landscape Then
+                paper = settings.PaperSize
                 settings.PaperSize = New PaperSize(paper.PaperName, paper.Height, paper.Width)
                 settings.Landscape = False
             End If
@@ -167,8 +167,10 @@ Namespace Global.Dundas.Charting.WinControl
                 dialog.Document = PrintDocument
                 dialog.ShowDialog()
             End Using
-            settings.PaperSize = paper
-            settings.Landscape = landscape
+            If paper IsNot Nothing Then
+                settings.PaperSize = paper
+                settings.Landscape = True
+            End If
             PrintDocument.PrintController = controller
         End Sub
 
