@@ -417,6 +417,23 @@ Partial Public Class FormGraph
             Case Graph.GraphType.BackgroundGraph
                 MenuItemShowBackGraph.Checked = True
         End Select
+        MergeMenusAgain()
+    End Sub
+
+    ''' <summary>
+    ''' Mono builds the MDI parent's merged menu once, from copies of the parent's and this
+    ''' window's menu items, when this window is first activated; the copies do not follow later
+    ''' changes of Checked, Enabled or Text. Merging both menus into it again brings it up to date.
+    ''' Mono paints the menu bar with the merged menu at each change, even while another window
+    ''' is the active one; setting a text again has it paint the active window's menu bar.
+    ''' </summary>
+    Private Sub MergeMenusAgain()
+        If Me.IsMdiChild Then
+            Me.MergedMenu.MenuItems.Clear()
+            Me.MergedMenu.MergeMenu(Me.MdiParent.Menu)
+            Me.MergedMenu.MergeMenu(Me.Menu)
+            Me.MergedMenu.MenuItems(0).Text = Me.MergedMenu.MenuItems(0).Text
+        End If
     End Sub
 
     Public Sub InitText()
@@ -466,6 +483,7 @@ Partial Public Class FormGraph
             objFormGraphSelector.Close()
             showSelector()
         End If
+        MergeMenusAgain()
 
     End Sub
 

@@ -9,56 +9,13 @@ Public Class GraphTests
         objSettings = settings
     End Sub
 
-    ''' <summary>
-    ''' A new datalog folder, set as the DataLog folder, holding Nord (60 and 70 dB) and Syd (70 and
-    ''' 72 dB), both read Monday 2 March 2026 at 10:50 and 10:55 with reference 70.
-    ''' </summary>
-    Private Function TwoDataLogs() As String
-        Dim folder As String = Path.Combine(objSettings.Folder, Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        WriteDataLog(folder, "Nord", New Date(2026, 3, 2, 10, 55, 0), 70, "6", "56")
-        WriteDataLog(folder, "Syd", New Date(2026, 3, 2, 10, 55, 0), 70, "56", "100")
-        FormMain.SoundLog.RegDatalogPath = folder
-        Return folder
-    End Function
-
-    ''' <summary>
-    ''' The main window's New graph, through the wizard over both datalogs.
-    ''' </summary>
-    Private Function NewGraph(ByVal main As FormMain, ByVal compare As Boolean) As FormGraph
-        Drive(Of FormGraphWizard)(AddressOf main.addGraph,
-            Sub(w)
-                Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, w.CheckedListSelectedFiles.Items.Cast(Of Object)().ToArray())
-                ' Without a checked file the wizard says so and stays.
-                Drive(Of Form)(AddressOf w.ButtonNext2.PerformClick, Sub(message) message.Close())
-                Assert.Equal(2, w.TabControlWizard.SelectedIndex)
-                w.CheckedListSelectedFiles.SetItemChecked(0, True)
-                w.CheckedListSelectedFiles.SetItemChecked(1, True)
-                w.ButtonNext2.PerformClick()
-                Assert.Equal(2, w.CheckedListSelectedSeries.CheckedItems.Count)
-                Assert.Equal("Nord", w.TextBoxGraphName.Text)
-                w.CheckBoxCompareHours.Checked = compare
-                ' A Tuesday window, which leaves these Monday readings alone.
-                Drive(Of FormFilter)(AddressOf w.ButtonFilter.PerformClick,
-                    Sub(f)
-                        Assert.False(f.NumericUpDownFrom2.Enabled)
-                        f.CheckBox2.Checked = True
-                        f.NumericUpDownFrom2.Value = 8
-                        f.NumericUpDownTo2.Value = 17
-                        f.ButtonOk.PerformClick()
-                    End Sub)
-                w.ButtonFinish.PerformClick()
-            End Sub)
-        Return main.MdiChildren.OfType(Of FormGraph)().Last()
-    End Function
-
     Private Shared Function Values(ByVal chart As Chart) As Double()()
         Return chart.Series.Select(Function(s) s.Points.Select(Function(p) p.YValues(0)).ToArray()).ToArray()
     End Function
 
     <Fact>
     Public Sub NewGraphBuildsTheSeriesThatTheGraphWindowCharts()
-        TwoDataLogs()
+        TwoDataLogs(objSettings.Folder)
         Dim main As New FormMain
         main.Show()
         Dim window As FormGraph = NewGraph(main, False)
@@ -79,7 +36,7 @@ Public Class GraphTests
 
     <Fact>
     Public Sub SelectorAndMenusSwitchTheViewAndTheGraphSeriesMenuReopensTheWizard()
-        TwoDataLogs()
+        TwoDataLogs(objSettings.Folder)
         Dim main As New FormMain
         main.Show()
         Dim window As FormGraph = NewGraph(main, False)
@@ -91,6 +48,9 @@ Public Class GraphTests
         Assert.Equal(Graph.ZoomLevel.Days, window.Graph.DisplayLevel)
         Assert.Equal(Graph.GraphType.BackgroundGraph, window.Graph.DisplayType)
         Assert.True(window.MenuItemShowDays.Checked)
+        ' The menu bar that the main window shows while the graph window is active follows too.
+        Dim merged As MenuItem = window.MergedMenu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = window.MenuItem4.Text)
+        Assert.Equal(window.MenuItem4.MenuItems.Cast(Of MenuItem)().Select(Function(m) (m.Checked, m.Enabled)), merged.MenuItems.Cast(Of MenuItem)().Select(Function(m) (m.Checked, m.Enabled)))
         Assert.Equal(New Double()() {New Double() {60}, New Double() {70}}, Values(window.ChartSound))
         Dim built As Object = window.Graph.GraphSeries(0)
         selector.ToolBarButtonCompare.Pushed = True

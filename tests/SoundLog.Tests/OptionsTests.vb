@@ -61,11 +61,16 @@ Public Class OptionsTests
         main.MdiChildren.OfType(Of FormStartup)().Single().Close()
         main.showStartupHelp()
         Dim help As FormStartup = main.MdiChildren.OfType(Of FormStartup)().Single()
+        TwoDataLogs(objSettings.Folder)
+        Dim graph As FormGraph = NewGraph(main, False)
+        Application.DoEvents()
         For Each language As String() In New String()() {New String() {"sv-SE", "&Arkiv", "Kom igång"}, New String() {"de-DE", "&Datei", "Erste Schritte"}, New String() {"en-US", "&File", "Getting started"}, New String() {"da-DK", "&Filer", "Kom godt i gang"}}
             FormMain.SoundLog.RegLocale = language(0)
             main.InitText()
             Assert.Equal(language(1), main.MenuFile.Text)
             Assert.Equal(language(2), help.Text)
+            ' The menu bar that the main window shows while the graph window is active.
+            Assert.Equal(New String() {language(1), graph.MenuItem4.Text}, graph.MergedMenu.MenuItems.Cast(Of MenuItem)().Take(2).Select(Function(m) m.Text))
         Next
         main.Close()
     End Sub

@@ -64,4 +64,47 @@ Public Module Helpers
         log.SaveFile(file)
         Return file
     End Function
+
+    ''' <summary>
+    ''' A new datalog folder in parent, set as the DataLog folder, holding Nord (60 and 70 dB) and
+    ''' Syd (70 and 72 dB), both read Monday 2 March 2026 at 10:50 and 10:55 with reference 70.
+    ''' </summary>
+    Public Function TwoDataLogs(ByVal parent As String) As String
+        Dim folder As String = Path.Combine(parent, Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        WriteDataLog(folder, "Nord", New Date(2026, 3, 2, 10, 55, 0), 70, "6", "56")
+        WriteDataLog(folder, "Syd", New Date(2026, 3, 2, 10, 55, 0), 70, "56", "100")
+        FormMain.SoundLog.RegDatalogPath = folder
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' The main window's New graph, through the wizard over both datalogs.
+    ''' </summary>
+    Public Function NewGraph(ByVal main As FormMain, ByVal compare As Boolean) As FormGraph
+        Drive(Of FormGraphWizard)(AddressOf main.addGraph,
+            Sub(w)
+                Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, w.CheckedListSelectedFiles.Items.Cast(Of Object)().ToArray())
+                ' Without a checked file the wizard says so and stays.
+                Drive(Of Form)(AddressOf w.ButtonNext2.PerformClick, Sub(message) message.Close())
+                Assert.Equal(2, w.TabControlWizard.SelectedIndex)
+                w.CheckedListSelectedFiles.SetItemChecked(0, True)
+                w.CheckedListSelectedFiles.SetItemChecked(1, True)
+                w.ButtonNext2.PerformClick()
+                Assert.Equal(2, w.CheckedListSelectedSeries.CheckedItems.Count)
+                Assert.Equal("Nord", w.TextBoxGraphName.Text)
+                w.CheckBoxCompareHours.Checked = compare
+                ' A Tuesday window, which leaves these Monday readings alone.
+                Drive(Of FormFilter)(AddressOf w.ButtonFilter.PerformClick,
+                    Sub(f)
+                        Assert.False(f.NumericUpDownFrom2.Enabled)
+                        f.CheckBox2.Checked = True
+                        f.NumericUpDownFrom2.Value = 8
+                        f.NumericUpDownTo2.Value = 17
+                        f.ButtonOk.PerformClick()
+                    End Sub)
+                w.ButtonFinish.PerformClick()
+            End Sub)
+        Return main.MdiChildren.OfType(Of FormGraph)().Last()
+    End Function
 End Module
