@@ -584,14 +584,15 @@ Partial Public Class FormGraph
     End Sub
 
     ''' <summary>
-    ''' Only a No answer skips saving. Any other result runs the save dialog, and the form closes
-    ''' even if that dialog is cancelled.
+    ''' No closes without saving, Yes runs the save dialog and then closes, even if that dialog is
+    ''' cancelled, and Cancel keeps the window open.
     ''' </summary>
     Private Sub MenuItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemClose.Click
         'Save?
-        If Message.Show(Message.Text.SaveOkCancel) = DialogResult.No Then
+        Dim answer As DialogResult = Message.Show(Message.Text.SaveOkCancel)
+        If answer = DialogResult.No Then
             Me.Close()
-        Else
+        ElseIf answer = DialogResult.Yes Then
             MenuItemSave_Click(sender, e)
             Me.Close()
         End If
@@ -645,6 +646,7 @@ Partial Public Class FormGraph
             'Set check marks
             SetMenuCheckMarks()
         End If
+        objFormGraphSeries.Dispose()
     End Sub
 
     ''' <summary>

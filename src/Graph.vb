@@ -441,9 +441,12 @@ Public Class Graph
         ' The second argument to File.Create is the buffer size in bytes. An existing file is
         ' overwritten.
         objFileStream = New StreamWriter(File.Create(filename, 2))
-        objFileStream.Write(toString())
-        objFileStream.Flush()
-        objFileStream.Close()
+        Try
+            objFileStream.Write(toString())
+            objFileStream.Flush()
+        Finally
+            objFileStream.Close()
+        End Try
         ' FileName is updated only after the write has completed.
         Me.FileName = filename
     End Sub
@@ -523,15 +526,15 @@ Public Class Graph
         Catch ioe As IOException
             Throw GraphException(filename, graphMessage.IOError)
         Catch ane As ArgumentNullException
-            MessageBox.Show(ane.ToString())
+            Throw GraphException(filename, graphMessage.FormatError)
         Catch ae As ArgumentException
-            MessageBox.Show(ae.ToString())
+            Throw GraphException(filename, graphMessage.FormatError)
         Catch sec As System.Security.SecurityException
             Throw GraphException(filename, graphMessage.UnauthError)
         Catch ex As UnauthorizedAccessException
             Throw GraphException(filename, graphMessage.UnauthError)
         Catch aoore As ArgumentOutOfRangeException
-            MessageBox.Show(aoore.ToString())
+            Throw GraphException(filename, graphMessage.FormatError)
         Finally
             ' inStream is still Nothing when File.OpenRead itself failed.
             If Not inStream Is Nothing Then inStream.Close()
@@ -585,11 +588,11 @@ Public Class Graph
         Next
     End Sub
     ''' <summary>
-    ''' This looks only at the first series in the whole list. On an empty list, indexing it raises
-    ''' ArgumentOutOfRangeException.
+    ''' This looks at the series added last, the minute series that the callers have just added. On
+    ''' an empty list, indexing it raises ArgumentOutOfRangeException.
     ''' </summary>
     Public Function NoSeries()
-        Return objGraphSeries(0).xSerie.Length = 0
+        Return objGraphSeries(objGraphSeries.Count - 1).xSerie.Length = 0
     End Function
 #End Region
 #Region "Funktioner"
@@ -609,6 +612,8 @@ Public Class Graph
             objExport.Close()
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+        Finally
+            If Not objExport Is Nothing Then objExport.Close()
         End Try
     End Sub
 #End Region

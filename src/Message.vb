@@ -4,7 +4,7 @@ Public Class Message
 		SaveOkCancel
 	End Enum
 	Private Shared arrTexts() As String = {"Vil du gemme grafen inden du lukker?"}
-	Private Shared arrButtons() As System.Windows.Forms.MessageBoxButtons = {MessageBoxButtons.YesNo}
+	Private Shared arrButtons() As System.Windows.Forms.MessageBoxButtons = {MessageBoxButtons.YesNoCancel}
 	Public Shared Function show(ByVal pointer As Text) As System.Windows.Forms.DialogResult
 		' Texts and buttons are picked by the enum's value, so each new Text member needs an entry
 		' at the same position in both arrays.

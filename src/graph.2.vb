@@ -76,7 +76,7 @@ Public Class GraphFilter
         Next
 
         ' Drops the separator after the last filter.
-        strBuild.Remove(strBuild.Length - ";".Length, ";".Length)
+        If colFilter.Count > 0 Then strBuild.Remove(strBuild.Length - ";".Length, ";".Length)
 
         toString = strBuild.ToString
     End Function
@@ -90,7 +90,7 @@ Public Class GraphFilter
 
         For iFilter As Integer = 0 To filter.Length - 1 Step 3
 
-            If filter.Length > 2 Then
+            If filter.Length > iFilter + 2 Then
 
                 Dim fil As Filter, fromTime, toTime As Date
 

@@ -57,7 +57,11 @@ Public Class GraphFileTests
         Assert.True(opened.GraphFilter.FullDaySet)
         Assert.Equal(New String() {"1;8;17", "0;0;0"}, opened.GraphFilter.Filter.Cast(Of Filter)().Select(Function(f) f.getString()).ToArray())
         Assert.Equal(2, window.ChartSound.Series.Count)
-        window.Close()
+        ' Closing asks whether to save first: Cancel keeps the window open, No closes it.
+        Drive(Of Form)(AddressOf window.MenuItemClose.PerformClick, Sub(box) box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Cancel").PerformClick())
+        Assert.False(window.IsDisposed)
+        Drive(Of Form)(AddressOf window.MenuItemClose.PerformClick, Sub(box) box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick())
+        Assert.True(window.IsDisposed)
 
         ' Without any weekday filter.
         graph.GraphFilter.Filter.Clear()
@@ -74,10 +78,15 @@ Public Class GraphFileTests
         Dim whole As String = TwoLogGraph().toString()
         Dim cut As String = Path.Combine(folder, "cut.slg")
         IO.File.WriteAllText(cut, whole.Substring(0, whole.IndexOf("[GraphSerie]")))
+        ' Cut short after a datalog's area, before its dates.
+        Dim cutInDataLog As String = Path.Combine(folder, "cutInDataLog.slg")
+        Dim area As String = "[DataLog]" & vbCrLf & "Nord" & vbCrLf
+        IO.File.WriteAllText(cutInDataLog, whole.Substring(0, whole.IndexOf(area) + area.Length))
 
         Assert.Equal("Fil: " & empty & " har et forkert format. Udpeg en anden måledata fil.", Assert.Throws(Of FileLoadException)(Function() New FormGraph(empty)).Message)
         Assert.Equal("Fil: " & datalog & " har et forkert format. Udpeg en anden måledata fil.", Assert.Throws(Of FileLoadException)(Function() New FormGraph(datalog)).Message)
         Assert.Equal("Fil: " & cut & " har et forkert format. Udpeg en anden måledata fil.", Assert.Throws(Of FileLoadException)(Function() New FormGraph(cut)).Message)
+        Assert.Equal("Fil: " & cutInDataLog & " har et forkert format. Udpeg en anden måledata fil.", Assert.Throws(Of FileLoadException)(Function() New FormGraph(cutInDataLog)).Message)
         Assert.Equal("Fil: " & empty & ".none ikke fundet!", Assert.Throws(Of FileLoadException)(Function() New FormGraph(empty & ".none")).Message)
     End Sub
 

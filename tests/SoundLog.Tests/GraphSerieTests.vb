@@ -82,6 +82,22 @@ Public Class GraphSerieTests
         weeks.useFilter(New GraphFilter With {.FullWeekSet = True})
         Assert.Equal(New Date(2026, 3, 9), weeks.xSerie.First())
         Assert.Equal(New Date(2026, 3, 16), weeks.xSerie.Last())
+
+        ' A graph builds the hour, day and week series of each datalog that keeps readings, here
+        ' Monday's at 10:50 and not the one at 20:00 that Monday's hours leave out, whichever comes first.
+        For Each emptyFirst As Boolean In New Boolean() {True, False}
+            Dim graph As New Graph With {.GraphFilter = New GraphFilter}
+            graph.GraphFilter.Filter.Add(New Filter(New Date(1900, 1, 1, 8, 0, 0), New Date(1900, 1, 1, 17, 0, 0), DayOfWeek.Monday))
+            Dim day As New DataLog("Dag", New Date(2026, 3, 2, 10, 50, 0), New Date(2026, 3, 2, 10, 55, 0), 70)
+            day.LoadValues(New String() {"56", "56"})
+            Dim evening As New DataLog("Aften", New Date(2026, 3, 2, 20, 0, 0), New Date(2026, 3, 2, 20, 5, 0), 70)
+            evening.LoadValues(New String() {"56", "56"})
+            graph.AddDataLog(If(emptyFirst, evening, day))
+            graph.AddDataLog(If(emptyFirst, day, evening))
+            graph.BuildSeries()
+            graph.DisplayLevel = Graph.ZoomLevel.Hours
+            Assert.Equal(New String() {"Dag", "Dag"}, graph.GraphSeries.Cast(Of GraphSerie)().Select(Function(serie) serie.Name))
+        Next
     End Sub
 
     <Fact>
