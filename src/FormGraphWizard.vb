@@ -131,10 +131,9 @@ Public Class FormGraphWizard
                     Next
                     CheckedListSelectedSeries.CheckOnClick = True
 
-                    reBuildSeriesList = False
+                    ' A file that did not load sent the wizard back to Files, to rebuild from there.
+                    reBuildSeriesList = (activeStep = WizardStep.Files)
                 End If
-
-                activeStep = stepToShow
 
                 'Set a the region the default name for the graph (just to get a user friendly name).
                 If objGraph.DatalogFiles.Count Then
@@ -284,8 +283,9 @@ Public Class FormGraphWizard
         reBuildSeriesList = True
     End Sub
 
-    Private Sub CheckedListSelectedFiles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListSelectedFiles.SelectedIndexChanged
-        ' A changed file selection means the series list is rebuilt the next time Setup is shown.
+    Private Sub CheckedListSelectedFiles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListSelectedFiles.SelectedIndexChanged, CheckedListSelectedFiles.ItemCheck
+        ' A changed file selection or check means the series list is rebuilt the next time Setup is
+        ' shown.
         reBuildSeriesList = True
     End Sub
 
@@ -305,6 +305,9 @@ Public Class FormGraphWizard
             TabControlWizard.SelectedIndex = activeStep
             'Get the log file folder.
             strCurrentDir = objGraph.Dir
+            LabelCatalogPath.Text = strCurrentDir
+            ' The list was built for the folder of the setting; this lists the graph's own folder.
+            reBuildFilesList = True
             ShowStep(WizardStep.Files)
             Dim idx As Int32
             For idx = 0 To CInt(CheckedListSelectedFiles.Items.Count - 1)
@@ -312,14 +315,12 @@ Public Class FormGraphWizard
                     CheckedListSelectedFiles.SetItemChecked(idx, True)
                 End If
             Next
-            For idx = 0 To CInt(CheckedListSelectedSeries.Items.Count - 1)
-                If objGraph.SelectedSeries.Contains(CheckedListSelectedSeries.Items(idx).ToString) Then
-                    CheckedListSelectedSeries.SetItemChecked(idx, True)
-                End If
-            Next
             ' This loads the re-checked files into the graph and rebuilds the series list from
-            ' them.
+            ' them, every series checked; then only the saved ones stay checked.
             ShowStep(WizardStep.Setup)
+            For idx = 0 To CInt(CheckedListSelectedSeries.Items.Count - 1)
+                CheckedListSelectedSeries.SetItemChecked(idx, objGraph.SelectedSeries.Contains(CheckedListSelectedSeries.Items(idx).ToString))
+            Next
 
             'Add graph properties to form.
             TextBoxGraphName.Text = objGraph.Name

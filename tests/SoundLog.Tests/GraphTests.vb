@@ -15,9 +15,24 @@ Public Class GraphTests
 
     <Fact>
     Public Sub NewGraphBuildsTheSeriesThatTheGraphWindowCharts()
-        TwoDataLogs(objSettings.Folder)
+        Dim folder As String = TwoDataLogs(objSettings.Folder)
         Dim main As New FormMain
         main.Show()
+        ' A checked file that does not load keeps the wizard at the files, to be built anew from there.
+        File.WriteAllText(Path.Combine(folder, "Bad.sld"), "[DataLog]")
+        Drive(Of FormGraphWizard)(AddressOf main.addGraph,
+            Sub(w)
+                w.CheckedListSelectedFiles.SetItemChecked(0, True)
+                w.CheckedListSelectedFiles.SetItemChecked(1, True)
+                Drive(Of Form)(AddressOf w.ButtonNext2.PerformClick, Sub(message) message.Close())
+                Assert.Equal(2, w.TabControlWizard.SelectedIndex)
+                w.CheckedListSelectedFiles.SetItemChecked(0, False)
+                w.ButtonNext2.PerformClick()
+                Assert.Equal(3, w.TabControlWizard.SelectedIndex)
+                Assert.Single(w.CheckedListSelectedSeries.Items)
+                w.ButtonCancel4.PerformClick()
+            End Sub)
+        File.Delete(Path.Combine(folder, "Bad.sld"))
         Dim window As FormGraph = NewGraph(main, False)
         Assert.Equal("Nord", window.Graph.Name)
         Assert.Equal(New Object() {"Nord.sld", "Syd.sld"}, window.Graph.SelectedFiles.ToArray())
@@ -62,6 +77,8 @@ Public Class GraphTests
         window.MenuItemShowAvgGraph.PerformClick()
         Assert.Equal(New Double()() {New Double() {67}, New Double() {71}}, Values(window.ChartSound))
 
+        ' The wizard opens at the graph's own folder, whatever folder the setting names now.
+        FormMain.SoundLog.RegDatalogPath = Path.Combine(objSettings.Folder, "DataLog")
         Drive(Of FormGraphWizard)(AddressOf window.MenuItemGraphSeries.PerformClick,
             Sub(w)
                 Assert.Equal(3, w.TabControlWizard.SelectedIndex)
@@ -71,6 +88,17 @@ Public Class GraphTests
                 w.ButtonFinish.PerformClick()
             End Sub)
         Assert.Equal(New Double()() {New Double() {67}}, Values(window.ChartSound))
+        ' It keeps the series chosen; a file's check changed at the files builds them anew.
+        Drive(Of FormGraphWizard)(AddressOf window.MenuItemGraphSeries.PerformClick,
+            Sub(w)
+                Assert.Equal(New Boolean() {True, False}, Enumerable.Range(0, 2).Select(Function(i) w.CheckedListSelectedSeries.GetItemChecked(i)))
+                w.ButtonPrev4.PerformClick()
+                w.CheckedListSelectedFiles.SetItemChecked(0, False)
+                w.ButtonNext2.PerformClick()
+                Assert.Single(w.CheckedListSelectedSeries.Items)
+                w.ButtonFinish.PerformClick()
+            End Sub)
+        Assert.Equal(New Double()() {New Double() {71}}, Values(window.ChartSound))
 
         window.Close()
         Assert.Empty(main.MdiChildren.OfType(Of FormGraphSelector)())
