@@ -30,6 +30,7 @@ Partial Public Class FormMain
             objChild.MdiParent = Me
             objChild.Show()
             objChildFormList.Add(objChild)
+            AddHandler objChild.Closed, AddressOf ChildFormClosed
         End If
     End Sub
     Public Sub loadData()
@@ -74,6 +75,7 @@ Partial Public Class FormMain
             objChild.Text = "Ny målegraf"
             objChild.Show()
             objChildFormList.Add(objChild)
+            AddHandler objChild.Closed, AddressOf ChildFormClosed
         End If
     End Sub
 
@@ -105,6 +107,7 @@ Partial Public Class FormMain
         objChild.MdiParent = Me
         objChild.Show()
         objChildFormList.Add(objChild)
+        AddHandler objChild.Closed, AddressOf ChildFormClosed
     End Sub
     Public Sub showHelp()
         Dim proc As New System.Diagnostics.Process
@@ -166,10 +169,14 @@ Partial Public Class FormMain
 
         For intCount = 0 To objChildFormList.Count - 1
             ' The call is late bound on an ArrayList item, so every form added to the list must
-            ' have a public InitText, or this throws at run time. Windows closed since stay in the
-            ' list and are passed over.
-            If Not objChildFormList(intCount).IsDisposed Then objChildFormList(intCount).InitText()
+            ' have a public InitText, or this throws at run time.
+            objChildFormList(intCount).InitText()
         Next
+    End Sub
+
+    Private Sub ChildFormClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' A closed window leaves the list, which no longer passes InitText on to it.
+        objChildFormList.Remove(sender)
     End Sub
 
     Private Sub MenuItemUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUpdates.Click

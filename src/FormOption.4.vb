@@ -196,17 +196,17 @@ Partial Public Class FormOption
     ''' </summary>
     Private Sub FormOption_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Assumes page 0 is the folder page and page 1 the filter page. If both flags are set, the
-        ' filter page ends up selected.
+        ' A tab page's Visible does not hide its tab, so the page that is not wanted is removed. If
+        ' both flags are set, neither page is left.
         If boOnlyDir Then
-            TabControlOptions.TabPages(1).Visible = False
-            TabControlOptions.TabPages(1).Enabled = False
+            TabControlOptions.TabPages.Remove(TabPageFilter)
+            TabPageFilter.Enabled = False
             TabControlOptions.SelectedTab = TabControlOptions.TabPages(0)
         End If
         If boOnlyFilter Then
-            TabControlOptions.TabPages(0).Visible = False
-            TabControlOptions.TabPages(0).Enabled = False
-            TabControlOptions.SelectedTab = TabControlOptions.TabPages(1)
+            TabControlOptions.SelectedTab = TabPageFilter
+            TabControlOptions.TabPages.Remove(TabPageDir)
+            TabPageDir.Enabled = False
         End If
         loadOptions()
         Me.setControls()

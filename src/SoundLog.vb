@@ -242,6 +242,7 @@ Public Class SoundLog
 				' 1300 gives 13:00. The division is floating, so a stored 1330 would give 13:18.
 				objFilter.FromTime = objFilter.FromTime.AddHours(objFilterKey.GetValue(SLSYS_KEY_FROMTIME) / 100)
 				objFilter.ToTime = objFilter.ToTime.AddHours(objFilterKey.GetValue(SLSYS_KEY_TOTIME) / 100)
+				objFilterKey.Close()
 				' Add to result
 				arrFilters.Add(objFilter)
 			Next
@@ -249,8 +250,9 @@ Public Class SoundLog
 		End Get
 		Set(ByVal Value As ArrayList)
 			' Delete existing
+			objFilterHoursKey.Close()
 			objFiltersKey.DeleteSubKeyTree("Hours")
-			objFiltersKey.CreateSubKey("Hours")
+			objFiltersKey.CreateSubKey("Hours").Close()
 
 			' New filter hours key
 			objFilterHoursKey = Registry.LocalMachine.OpenSubKey(SLSYS_REG_FILTERHOURS, True)
@@ -267,6 +269,7 @@ Public Class SoundLog
 				' Only the hour is kept; minutes are dropped.
 				objFilter.SetValue(SLSYS_KEY_FROMTIME, Value(i).FromTime.Hour * 100)
 				objFilter.SetValue(SLSYS_KEY_TOTIME, Value(i).ToTime.Hour * 100)
+				objFilter.Close()
 			Next
 
 		End Set
