@@ -2,6 +2,8 @@ Option Strict Off
 Option Explicit On 
 Partial Public Class FormOption
 	Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナ生成のコード "
+#End Region
 #Region "Code Windows Form Designer"
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormOption))
