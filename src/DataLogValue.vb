@@ -1,10 +1,10 @@
 Public Class DataLogValue
 
-    Private intDBValue As Short
+    Private intRawValue As Short
 
     Public ReadOnly Property RawValue() As Short
         Get
-            Return intDBValue
+            Return intRawValue
         End Get
     End Property
 
@@ -13,20 +13,20 @@ Public Class DataLogValue
         Get
             ' Raw 100, reference 90: 20 + 90 - 17.5 = 92.5, which rounds to even as 92. Raw zero
             ' gives negative infinity; negative raw gives NaN.
-            Return Math.Round((Math.Log10(Convert.ToDouble(intDBValue)) * 10) + reference - 17.5, 0)
+            Return Math.Round((Math.Log10(Convert.ToDouble(intRawValue)) * 10) + reference - 17.5, 0)
         End Get
     End Property
 
     'Return just the raw value as a string
     Public Overrides Function ToString() As String
-        Dim strDBValue As String = intDBValue.ToString
+        Dim strDBValue As String = intRawValue.ToString
         Return strDBValue
     End Function
 
-    Public Sub New(ByVal dbValue As Short)
+    Public Sub New(ByVal rawValue As Short)
         MyBase.New()
 
-        intDBValue = dbValue
+        intRawValue = rawValue
 
     End Sub
 

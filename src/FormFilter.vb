@@ -9,7 +9,7 @@ Partial Public Class FormFilter
         MyBase.New()
         ' The UI culture has to be set before InitializeComponent, because the resource manager
         ' there looks up localized texts and layout by the current UI culture.
-        Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(FormMain.soundLog.regLocale)
+        Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(FormMain.SoundLog.RegLocale)
 
         'Aufruf für den Windows Form-Designer erforderlich.
         InitializeComponent()

@@ -38,19 +38,19 @@ Partial Public Class FormGraph
     Private dateStartDateTime As Date
 
     'Chart area variables
-    Private intLabelInterval As Single
+    Private sngLabelInterval As Single
     ''' <summary>
-    ''' These interval fields are Single despite the int prefix, because InitChart stores fractions
-    ''' such as 1/7 and 5/60 that an Integer would round to 0.
+    ''' These interval fields are Single, because InitChart stores fractions such as 1/7 and 5/60
+    ''' that an Integer would round to 0.
     ''' </summary>
-    Private intLabelIntervalOffset As Single
-    Private intMajorTickIntervalOffset As Single
-    Private intMajorInterval As Single
-    Private intMajorIntervalOffset As Single
-    Private intMinorInterval As Single
+    Private sngLabelIntervalOffset As Single
+    Private sngMajorTickIntervalOffset As Single
+    Private sngMajorInterval As Single
+    Private sngMajorIntervalOffset As Single
+    Private sngMinorInterval As Single
     Private strLabelStyle As String
     Private strChartTitle As String
-    Private intViewSize As Single
+    Private sngViewSize As Single
     Private boMargin As Boolean
     Private enumIntervalType As DateTimeIntervalType
     Private enumIntervalOffsetType As DateTimeIntervalType
@@ -87,9 +87,9 @@ Partial Public Class FormGraph
     ''' </summary>
     Public Sub InitChart(ByVal ChartAggregationLevel As Graph.ZoomLevel)
         'Default values
-        intMajorIntervalOffset = 0
-        intMajorTickIntervalOffset = 0
-        intLabelIntervalOffset = 0
+        sngMajorIntervalOffset = 0
+        sngMajorTickIntervalOffset = 0
+        sngLabelIntervalOffset = 0
         enumIntervalOffsetType = DateTimeIntervalType.Number
         strChartTitle = objGraph.GraphName
 
@@ -98,49 +98,49 @@ Partial Public Class FormGraph
                 boMargin = False
                 Select Case ChartAggregationLevel
                     Case Graph.ZoomLevel.Minutes
-                        intLabelInterval = 2
-                        intMajorInterval = 1
+                        sngLabelInterval = 2
+                        sngMajorInterval = 1
                         ' A quarter minute gives a minor grid line every 15 seconds.
-                        intMinorInterval = intMajorInterval / 4
+                        sngMinorInterval = sngMajorInterval / 4
                         enumIntervalType = DateTimeIntervalType.Minutes
-                        intViewSize = 6 '6
+                        sngViewSize = 6 '6
                         strLabelStyle = "g"
                     Case Graph.ZoomLevel.Hours
-                        intLabelInterval = 1
-                        intMajorInterval = 1
+                        sngLabelInterval = 1
+                        sngMajorInterval = 1
                         ' 1/12 hour puts a minor grid line every 5 minutes.
-                        intMinorInterval = intMajorInterval / 12
+                        sngMinorInterval = sngMajorInterval / 12
                         enumIntervalType = DateTimeIntervalType.Hours
                         ' This replaces the label interval of 1 set above. 5/60 of an hour puts a
                         ' label every 5 minutes.
-                        intLabelInterval = 5 / 60
-                        intViewSize = 1 ' 1 dagar
+                        sngLabelInterval = 5 / 60
+                        sngViewSize = 1 ' 1 dagar
                         strLabelStyle = "t"
                     Case Graph.ZoomLevel.Days
-                        intMajorInterval = 1
+                        sngMajorInterval = 1
                         enumIntervalType = DateTimeIntervalType.Days
                         ' 1/7 of a day puts about 3 hours 26 minutes between minor grid lines.
-                        intMinorInterval = 1 / 7
-                        intLabelInterval = 1 / 7
-                        intViewSize = 1 ' 1 vecka
+                        sngMinorInterval = 1 / 7
+                        sngLabelInterval = 1 / 7
+                        sngViewSize = 1 ' 1 vecka
                         strLabelStyle = "dddd"
                         ' In Days and Weeks the grid, ticks and labels are shifted by 1 hour,
                         ' since the offset type is Hours, so they fall at 01:00 rather than
                         ' midnight.
-                        intMajorIntervalOffset = 1
-                        intMajorTickIntervalOffset = 1
-                        intLabelIntervalOffset = 1
+                        sngMajorIntervalOffset = 1
+                        sngMajorTickIntervalOffset = 1
+                        sngLabelIntervalOffset = 1
                         enumIntervalOffsetType = DateTimeIntervalType.Hours
                     Case Graph.ZoomLevel.Weeks
-                        intLabelInterval = 1
-                        intMajorInterval = 1
-                        intMinorInterval = intMajorInterval / 7
+                        sngLabelInterval = 1
+                        sngMajorInterval = 1
+                        sngMinorInterval = sngMajorInterval / 7
                         enumIntervalType = DateTimeIntervalType.Days
-                        intViewSize = 4
+                        sngViewSize = 4
                         strLabelStyle = "D"
-                        intMajorIntervalOffset = 1
-                        intMajorTickIntervalOffset = 1
-                        intLabelIntervalOffset = 1
+                        sngMajorIntervalOffset = 1
+                        sngMajorTickIntervalOffset = 1
+                        sngLabelIntervalOffset = 1
                         enumIntervalOffsetType = DateTimeIntervalType.Hours
                 End Select
             Case Else
@@ -150,40 +150,40 @@ Partial Public Class FormGraph
 
                 Select Case ChartAggregationLevel
                     Case Graph.ZoomLevel.Minutes
-                        intLabelInterval = 1 / 2
-                        intMajorInterval = 1
-                        intMinorInterval = intMajorInterval / 12
+                        sngLabelInterval = 1 / 2
+                        sngMajorInterval = 1
+                        sngMinorInterval = sngMajorInterval / 12
                         enumIntervalType = DateTimeIntervalType.Minutes
-                        intViewSize = 1 ' 1 timme
+                        sngViewSize = 1 ' 1 timme
                         strLabelStyle = "g"
                     Case Graph.ZoomLevel.Hours
-                        intMajorInterval = 1
-                        intMinorInterval = 1 / 12
+                        sngMajorInterval = 1
+                        sngMinorInterval = 1 / 12
                         enumIntervalType = DateTimeIntervalType.Hours
-                        intLabelInterval = 5 / 60
-                        intViewSize = 1 / 2 ' 12 timmar
+                        sngLabelInterval = 5 / 60
+                        sngViewSize = 1 / 2 ' 12 timmar
                         strLabelStyle = "t"
                     Case Graph.ZoomLevel.Days
-                        intMajorInterval = 1
-                        intMinorInterval = intMajorInterval / 7
+                        sngMajorInterval = 1
+                        sngMinorInterval = sngMajorInterval / 7
                         enumIntervalType = DateTimeIntervalType.Days
-                        intLabelInterval = 1 / 7
-                        intViewSize = 1 ' 1 vecka
+                        sngLabelInterval = 1 / 7
+                        sngViewSize = 1 ' 1 vecka
                         strLabelStyle = "dddd"
-                        intMajorIntervalOffset = 1
-                        intMajorTickIntervalOffset = 1
-                        intLabelIntervalOffset = 1
+                        sngMajorIntervalOffset = 1
+                        sngMajorTickIntervalOffset = 1
+                        sngLabelIntervalOffset = 1
                         enumIntervalOffsetType = DateTimeIntervalType.Hours
                     Case Graph.ZoomLevel.Weeks
-                        intLabelInterval = 1
-                        intMajorInterval = 1
-                        intMinorInterval = intMajorInterval / 7
+                        sngLabelInterval = 1
+                        sngMajorInterval = 1
+                        sngMinorInterval = sngMajorInterval / 7
                         enumIntervalType = DateTimeIntervalType.Days
-                        intViewSize = 2
+                        sngViewSize = 2
                         strLabelStyle = "D"
-                        intMajorIntervalOffset = 1
-                        intMajorTickIntervalOffset = 1
-                        intLabelIntervalOffset = 1
+                        sngMajorIntervalOffset = 1
+                        sngMajorTickIntervalOffset = 1
+                        sngLabelIntervalOffset = 1
                         enumIntervalOffsetType = DateTimeIntervalType.Hours
                 End Select
         End Select
@@ -198,7 +198,7 @@ Partial Public Class FormGraph
         ChartSound.Series.Clear()
 
         Dim i As Integer
-        Dim iChartSeriers As Integer = 0
+        Dim iChartSeries As Integer = 0
 
         'Skapa "Serier" i chart komponenten och lägg till data från "Serier" i grafen
         For i = 0 To objGraph.GraphSeries.Count - 1
@@ -206,7 +206,7 @@ Partial Public Class FormGraph
 
             ' The number prefix counts shown series only, so legend entries run 1, 2, 3 even when
             ' graph series of another type lie between them.
-            aChartSeries.Name = CStr(iChartSeriers + 1) & ": " & objGraph.GraphSeries.Item(i).ToString
+            aChartSeries.Name = CStr(iChartSeries + 1) & ": " & objGraph.GraphSeries.Item(i).ToString
             aChartSeries.BorderWidth = 2
             'Visa endast valt seriertyp
             If Me.Graph.DisplayType = objGraph.GraphSeries.Item(i).SerieType Then
@@ -222,7 +222,7 @@ Partial Public Class FormGraph
                 End Select
 
                 ' The chart holds only the series that match DisplayType, so its indexes run apart
-                ' from i. iChartSeriers counts the added series and is what Series(...) below must
+                ' from i. iChartSeries counts the added series and is what Series(...) below must
                 ' use; indexing by i would miss or overrun once a series is skipped.
                 ChartSound.Series.Add(aChartSeries)
 
@@ -233,32 +233,32 @@ Partial Public Class FormGraph
                             ' With the compare flag for the current level set, X values come from
                             ' xSerieSplit with dateOffset and GraphFilter; otherwise they come
                             ' from the plain xSerie. The Y values are the same in both cases.
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         Else
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         End If
                     Case Graph.ZoomLevel.Hours
                         If objGraph.CompareHours Then
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         Else
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         End If
                     Case Graph.ZoomLevel.Days
                         If objGraph.CompareDays Then
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         Else
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         End If
                     Case Graph.ZoomLevel.Weeks
                         If objGraph.CompareWeeks Then
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerieSplit(dateOffset, objGraph.GraphFilter), System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         Else
-                            ChartSound.Series(iChartSeriers).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
+                            ChartSound.Series(iChartSeries).Points.DataBindXY(CType(objGraph.GraphSeries.Item(i).xSerie, System.Collections.IEnumerable), New System.Collections.IEnumerable() {CType(objGraph.GraphSeries.Item(i).ySerie, System.Collections.IEnumerable)})
                         End If
                 End Select
-                ' Advance only after a series is added, so iChartSeriers stays equal to the index
+                ' Advance only after a series is added, so iChartSeries stays equal to the index
                 ' of the next chart series.
-                iChartSeriers = iChartSeriers + 1
+                iChartSeries = iChartSeries + 1
             End If
 
         Next
@@ -274,8 +274,8 @@ Partial Public Class FormGraph
         Dim objDateLast As New GraphDate
 
         'Set value for first and last date in graph 
-        objDate.GraphDate = objGraph.GetLowestDateTime()
-        objDateLast.GraphDate = objGraph.GetHighestDateTime()
+        objDate.graphDate = objGraph.GetLowestDateTime()
+        objDateLast.graphDate = objGraph.getHighestDateTime()
 
         'Sätt standardvärde på diagramområdets placering i form
         ChartSound.ChartAreas(0).Position.Auto = False
@@ -306,21 +306,21 @@ Partial Public Class FormGraph
 
         'End of default values
 
-        ChartSound.ChartAreas(0).AxisX.LabelStyle.Interval = intLabelInterval
+        ChartSound.ChartAreas(0).AxisX.LabelStyle.Interval = sngLabelInterval
         ChartSound.ChartAreas(0).AxisX.LabelStyle.IntervalType = enumIntervalType
-        ChartSound.ChartAreas(0).AxisX.LabelStyle.IntervalOffset = intLabelIntervalOffset
+        ChartSound.ChartAreas(0).AxisX.LabelStyle.IntervalOffset = sngLabelIntervalOffset
         ChartSound.ChartAreas(0).AxisX.LabelStyle.IntervalOffsetType = enumIntervalOffsetType
-        ChartSound.ChartAreas(0).AxisX.MajorTickMark.Interval = intMajorInterval
+        ChartSound.ChartAreas(0).AxisX.MajorTickMark.Interval = sngMajorInterval
         ChartSound.ChartAreas(0).AxisX.MajorTickMark.IntervalType = enumIntervalType
-        ChartSound.ChartAreas(0).AxisX.MajorTickMark.IntervalOffset = intMajorIntervalOffset
+        ChartSound.ChartAreas(0).AxisX.MajorTickMark.IntervalOffset = sngMajorIntervalOffset
         ChartSound.ChartAreas(0).AxisX.MajorTickMark.IntervalOffsetType = enumIntervalOffsetType
-        ChartSound.ChartAreas(0).AxisX.MajorGrid.Interval = intMajorInterval
+        ChartSound.ChartAreas(0).AxisX.MajorGrid.Interval = sngMajorInterval
         ChartSound.ChartAreas(0).AxisX.MajorGrid.IntervalType = enumIntervalType
-        ChartSound.ChartAreas(0).AxisX.MajorGrid.IntervalOffset = intMajorIntervalOffset
+        ChartSound.ChartAreas(0).AxisX.MajorGrid.IntervalOffset = sngMajorIntervalOffset
         ChartSound.ChartAreas(0).AxisX.MajorGrid.IntervalOffsetType = enumIntervalOffsetType
-        ChartSound.ChartAreas(0).AxisX.MinorGrid.Interval = intMinorInterval
+        ChartSound.ChartAreas(0).AxisX.MinorGrid.Interval = sngMinorInterval
         ChartSound.ChartAreas(0).AxisX.MinorGrid.IntervalType = enumIntervalType
-        ChartSound.ChartAreas(0).AxisX.MinorGrid.IntervalOffset = intMajorIntervalOffset
+        ChartSound.ChartAreas(0).AxisX.MinorGrid.IntervalOffset = sngMajorIntervalOffset
         ChartSound.ChartAreas(0).AxisX.MinorGrid.IntervalOffsetType = enumIntervalOffsetType
         ChartSound.ChartAreas(0).AxisX.MinorGrid.LineStyle = ChartDashStyle.Dot
         ChartSound.ChartAreas(0).AxisX.MinorGrid.LineColor = Color.DarkGray
@@ -333,24 +333,24 @@ Partial Public Class FormGraph
         ChartSound.Title = strChartTitle
         ChartSound.TitleFont = New Font("Times New Roman", 12, FontStyle.Regular)
 
-        ChartSound.ChartAreas(0).AxisX.View.Zoom(objDate.firstInterval(objGraph.DisplayLevel, objGraph.DisplayType).ToOADate, intViewSize, enumIntervalType)
+        ChartSound.ChartAreas(0).AxisX.View.Zoom(objDate.firstInterval(objGraph.DisplayLevel, objGraph.DisplayType).ToOADate, sngViewSize, enumIntervalType)
         ChartSound.ChartAreas(0).AxisX.View.Position = objDate.firstInterval(objGraph.DisplayLevel, objGraph.DisplayType).ToOADate
-        ChartSound.ChartAreas(0).AxisX.View.SmallScrollSize = intViewSize
+        ChartSound.ChartAreas(0).AxisX.View.SmallScrollSize = sngViewSize
         ' Only this second assignment takes effect, so a scroll-button click moves by one minor
         ' interval, such as 5 minutes at the Hours level.
-        ChartSound.ChartAreas(0).AxisX.View.SmallScrollSize = intMinorInterval
+        ChartSound.ChartAreas(0).AxisX.View.SmallScrollSize = sngMinorInterval
         ChartSound.ChartAreas(0).AxisX.View.SmallScrollSizeType = enumIntervalType
         ChartSound.ChartAreas(0).AxisX.View.Zoomable = True
         ' View.Size is counted in enumIntervalType units, so the dB view at the Minutes level
         ' shows 6 minutes at a time.
-        ChartSound.ChartAreas(0).AxisX.View.Size = intViewSize
+        ChartSound.ChartAreas(0).AxisX.View.Size = sngViewSize
         ChartSound.ChartAreas(0).AxisX.View.SizeType = enumIntervalType
         ChartSound.ChartAreas(0).CursorX.UserEnabled = False
         ' User cursor and selection are off, so the visible range changes only through the scroll
         ' bar and the Zoom call above.
         ChartSound.ChartAreas(0).CursorX.UserSelection = False
 
-        ChartSound.ChartAreas(0).CursorX.Interval = intViewSize
+        ChartSound.ChartAreas(0).CursorX.Interval = sngViewSize
         ChartSound.ChartAreas(0).CursorX.IntervalType = enumIntervalType
         ChartSound.ChartAreas(0).AxisX.ScrollBar.Buttons = ScrollBarButtonStyle.SmallScroll
 

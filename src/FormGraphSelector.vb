@@ -11,7 +11,7 @@ Partial Public Class FormGraphSelector
 
         ' Set before InitializeComponent, because the designer loads captions and tooltips from
         ' resources in the current UI culture. This changes the culture for the whole thread.
-        Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(FormMain.soundLog.RegLocale)
+        Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(FormMain.SoundLog.RegLocale)
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()

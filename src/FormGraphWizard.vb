@@ -137,7 +137,7 @@ Public Class FormGraphWizard
 
                 'Set a the region the default name for the graph (just to get a user friendly name).
                 If objGraph.DatalogFiles.Count Then
-                    TextBoxGraphName.Text = objGraph.DatalogFiles.Item(0).area
+                    TextBoxGraphName.Text = objGraph.DatalogFiles.Item(0).Area
                 End If
 
                 TextBoxGraphName.Focus()

@@ -86,15 +86,14 @@ Partial Public Class FormMain
     Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objSplash As New FormSplash
         objSplash.Show()
-        Dim nowNow As DateTime
-        nowNow = DateTime.Now
+        Dim startTime As DateTime
+        startTime = DateTime.Now
         Dim objTimeSpan As TimeSpan
         ' This busy-waits about three seconds on the UI thread. DoEvents keeps the splash painted
         ' meanwhile, and startup help opens only after the splash closes.
         Do
             Application.DoEvents()
-            Dim tmpNow As DateTime = DateTime.Now
-            objTimeSpan = tmpNow - nowNow
+            objTimeSpan = DateTime.Now - startTime
         Loop Until objTimeSpan.Seconds >= 3
         objSplash.Close()
 

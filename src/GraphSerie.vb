@@ -119,20 +119,17 @@ Public Class GraphSerie
     'As above but filtered. Important: this only works at zoomlevel 5 minutes. If zoomlevel is changed a new graphserie must be created
     Public Property xSerieSplit(ByVal offset As Date, ByVal filter As GraphFilter) As Date()
         Get
-            Dim retXSerie(Me.xSerie.Length) As Date
-            Dim o As Date
-            o = offset
-            o = o.AddDays(filter.getOffsetDays)
+            Dim target As Date = offset.AddDays(filter.getOffsetDays)
 
-            retXSerie = Me.xSerie
-            Dim Seconds As New TimeSpan
+            Dim retXSerie() As Date = Me.xSerie
+            Dim shift As TimeSpan
             Dim x As Integer
             ' The shift is the distance from the first reading's midnight to offset plus the
             ' filter's offset days. Subtracting it moves the first reading's day onto that target
             ' and keeps every time of day. Needs at least one reading.
-            Seconds = retXSerie(0).Date.Subtract(o)
+            shift = retXSerie(0).Date.Subtract(target)
             For x = 0 To retXSerie.Length - 1
-                retXSerie(x) = retXSerie(x).Subtract(Seconds)
+                retXSerie(x) = retXSerie(x).Subtract(shift)
             Next
 
             Return retXSerie
@@ -424,7 +421,7 @@ Public Class GraphSerie
         Dim sundayFrom As Date
         Dim sundayTo As Date
 
-        Dim pointerXSerieIsInTimeSpan As Boolean
+        Dim pointerXSerieIsInFullHours As Boolean
 
         Dim XSerieList As New ArrayList
         Dim YSerieList As New ArrayList
@@ -443,36 +440,36 @@ Public Class GraphSerie
         Dim LastWeek As Date = arrXSerie(arrXSerie.Length - 1).Date.AddDays(-(arrXSerie(arrXSerie.Length - 1).DayOfWeek) + 1)
 
         'If there is filter set for a day, weekday etc, the appropriate From and To variable are set
-        Dim SeasonOfDay As Object
+        Dim filterDay As Object
         ' If several entries name the same weekday, the last one wins. Weekdays without an entry
         ' keep all their readings.
         For i = 0 To filter.Filter.Count - 1
-            SeasonOfDay = filter.Filter(i).DayOfWeek
-            If SeasonOfDay = DayOfWeek.Monday Then
+            filterDay = filter.Filter(i).DayOfWeek
+            If filterDay = DayOfWeek.Monday Then
                 mondayFrom = filter.Filter(i).FromTime
                 mondayTo = filter.Filter(i).ToTime
                 mondayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Tuesday Then
+            ElseIf filterDay = DayOfWeek.Tuesday Then
                 tuesdayFrom = filter.Filter(i).FromTime
                 tuesdayTo = filter.Filter(i).ToTime
                 tuesdayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Wednesday Then
+            ElseIf filterDay = DayOfWeek.Wednesday Then
                 wednesdayFrom = filter.Filter(i).FromTime
                 wednesdayTo = filter.Filter(i).ToTime
                 wednesdayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Thursday Then
+            ElseIf filterDay = DayOfWeek.Thursday Then
                 thursdayFrom = filter.Filter(i).FromTime
                 thursdayTo = filter.Filter(i).ToTime
                 thursdayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Friday Then
+            ElseIf filterDay = DayOfWeek.Friday Then
                 fridayFrom = filter.Filter(i).FromTime
                 fridayTo = filter.Filter(i).ToTime
                 fridayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Saturday Then
+            ElseIf filterDay = DayOfWeek.Saturday Then
                 saturdayFrom = filter.Filter(i).FromTime
                 saturdayTo = filter.Filter(i).ToTime
                 saturdayfilset = True
-            ElseIf SeasonOfDay = DayOfWeek.Sunday Then
+            ElseIf filterDay = DayOfWeek.Sunday Then
                 sundayFrom = filter.Filter(i).FromTime
                 sundayTo = filter.Filter(i).ToTime
                 sundayfilset = True
@@ -480,67 +477,67 @@ Public Class GraphSerie
         Next i
 
         For i = 0 To arrXSerie.Length - 1
-            pointerXSerieIsInTimeSpan = True
+            pointerXSerieIsInFullHours = True
 
             '' If fullHourSet is true only the N measures are taken for which every measure has his correspondend measure N hours after its filter-start.
             '' If fullHourSet is false only the first N measures of the current hour are taken. 
             If filter.FullHourSet = True And LastHour > HourTo Then
                 If arrXSerie(i) >= HourTo Then
-                    pointerXSerieIsInTimeSpan = True
+                    pointerXSerieIsInFullHours = True
                 Else
-                    pointerXSerieIsInTimeSpan = False
+                    pointerXSerieIsInFullHours = False
                 End If
-                If arrXSerie(i) > LastHour Or pointerXSerieIsInTimeSpan = False Then
-                    pointerXSerieIsInTimeSpan = False
+                If arrXSerie(i) > LastHour Or pointerXSerieIsInFullHours = False Then
+                    pointerXSerieIsInFullHours = False
                 Else
-                    pointerXSerieIsInTimeSpan = True
+                    pointerXSerieIsInFullHours = True
                 End If
             Else
-                pointerXSerieIsInTimeSpan = True
+                pointerXSerieIsInFullHours = True
             End If
 
             '' Dito for day
-            Dim pointerXSerieIsInTimeSpan2 As Boolean = True
+            Dim pointerXSerieIsInFullDays As Boolean = True
             ' The same for days: keeps readings from the first midnight after the start up to the
             ' midnight that begins the last day.
             If filter.FullDaySet = True And LastDay > DayTo Then
                 If arrXSerie(i) >= DayTo Then
-                    pointerXSerieIsInTimeSpan2 = True
+                    pointerXSerieIsInFullDays = True
                 Else
-                    pointerXSerieIsInTimeSpan2 = False
+                    pointerXSerieIsInFullDays = False
                 End If
-                If arrXSerie(i) > LastDay Or pointerXSerieIsInTimeSpan2 = False Then
-                    pointerXSerieIsInTimeSpan2 = False
+                If arrXSerie(i) > LastDay Or pointerXSerieIsInFullDays = False Then
+                    pointerXSerieIsInFullDays = False
                 Else
-                    pointerXSerieIsInTimeSpan2 = True
+                    pointerXSerieIsInFullDays = True
                 End If
             Else
-                pointerXSerieIsInTimeSpan2 = True
+                pointerXSerieIsInFullDays = True
             End If
 
             '' Dito for weeks
-            Dim pointerXSerieIsInTimeSpan3 As Boolean = True
+            Dim pointerXSerieIsInFullWeeks As Boolean = True
             ' The same for weeks: keeps readings from WeekFrom up to LastWeek.
             If filter.FullWeekSet = True And LastWeek > WeekFrom Then
                 If arrXSerie(i) >= WeekFrom Then
-                    pointerXSerieIsInTimeSpan3 = True
+                    pointerXSerieIsInFullWeeks = True
                 Else
-                    pointerXSerieIsInTimeSpan3 = False
+                    pointerXSerieIsInFullWeeks = False
                 End If
-                If arrXSerie(i) > LastWeek Or pointerXSerieIsInTimeSpan3 = False Then
-                    pointerXSerieIsInTimeSpan3 = False
+                If arrXSerie(i) > LastWeek Or pointerXSerieIsInFullWeeks = False Then
+                    pointerXSerieIsInFullWeeks = False
                 Else
-                    pointerXSerieIsInTimeSpan3 = True
+                    pointerXSerieIsInFullWeeks = True
                 End If
             Else
-                pointerXSerieIsInTimeSpan3 = True
+                pointerXSerieIsInFullWeeks = True
             End If
 
             '' If this measure has to be taken from the serie will be decide in the following lines containing a select case.
-            If pointerXSerieIsInTimeSpan = True And pointerXSerieIsInTimeSpan2 = True And pointerXSerieIsInTimeSpan3 = True Then
-                Dim SeasonOfXSerie As Integer = arrXSerie(i).DayOfWeek
+            If pointerXSerieIsInFullHours = True And pointerXSerieIsInFullDays = True And pointerXSerieIsInFullWeeks = True Then
+                Dim xSerieDay As Integer = arrXSerie(i).DayOfWeek
                 Dim pointerInRange As Boolean
-                Select Case SeasonOfXSerie
+                Select Case xSerieDay
                     Case DayOfWeek.Monday
                         If mondayfilset = True Then
                             ' The window compares whole hours and includes both ends: From 08:30
