@@ -19,8 +19,7 @@ Public Class DataLogValue
 
     'Return just the raw value as a string
     Public Overrides Function ToString() As String
-        Dim strDBValue As String = intRawValue.ToString
-        Return strDBValue
+        Return intRawValue.ToString
     End Function
 
     Public Sub New(ByVal rawValue As Short)

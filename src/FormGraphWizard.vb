@@ -97,7 +97,7 @@ Public Class FormGraphWizard
                     Dim Serie As GraphSerie
                     ' The Int16 counter limits this to 32767 checked files. With no checked files
                     ' the loop does not run.
-                    For idx = 0 To CInt(CheckedListSelectedFiles.CheckedItems.Count - 1)
+                    For idx = 0 To CheckedListSelectedFiles.CheckedItems.Count - 1
                         aFile = New DataLog
                         Try
                             aFile.LoadFile(strCurrentDir + "\" + CheckedListSelectedFiles.CheckedItems.Item(idx))
@@ -125,7 +125,7 @@ Public Class FormGraphWizard
                     'Add series to series checkbox.
                     CheckedListSelectedSeries.Items.Clear()
                     Dim series As Int16
-                    For series = 0 To CInt(objTmpGraph.GraphSeries.Count - 1)
+                    For series = 0 To objTmpGraph.GraphSeries.Count - 1
                         ' Every series is added already checked.
                         CheckedListSelectedSeries.Items.Add(objTmpGraph.GraphSeries(series), True)
                     Next
@@ -154,7 +154,7 @@ Public Class FormGraphWizard
                 ' BackgroundGraph before each buildSeries call, for hours, days and weeks. That
                 ' makes up to six derived series per series, and the switch must come before each
                 ' call.
-                For series = 0 To CInt(CheckedListSelectedSeries.CheckedItems.Count - 1)
+                For series = 0 To CheckedListSelectedSeries.CheckedItems.Count - 1
                     'Copy filter and add difference series.
                     CheckedListSelectedSeries.CheckedItems.Item(series).useFilter(objGraph.GraphFilter)
                     'Add serie.
@@ -251,12 +251,12 @@ Public Class FormGraphWizard
         objGraph.Dir = strCurrentDir
         ' Cleared so the saved selection replaces the previous one rather than adding to it.
         objGraph.SelectedFiles.Clear()
-        For idx = 0 To CInt(CheckedListSelectedFiles.CheckedItems.Count - 1)
+        For idx = 0 To CheckedListSelectedFiles.CheckedItems.Count - 1
             objGraph.SelectedFiles.Add(CheckedListSelectedFiles.CheckedItems.Item(idx).ToString)
         Next
         'Add series to graph object.
         objGraph.SelectedSeries.Clear()
-        For idx = 0 To CInt(CheckedListSelectedSeries.CheckedItems.Count - 1)
+        For idx = 0 To CheckedListSelectedSeries.CheckedItems.Count - 1
             ' Series are saved and matched later by their ToString text.
             objGraph.SelectedSeries.Add(CheckedListSelectedSeries.CheckedItems.Item(idx).ToString)
         Next
@@ -310,7 +310,7 @@ Public Class FormGraphWizard
             reBuildFilesList = True
             ShowStep(WizardStep.Files)
             Dim idx As Int32
-            For idx = 0 To CInt(CheckedListSelectedFiles.Items.Count - 1)
+            For idx = 0 To CheckedListSelectedFiles.Items.Count - 1
                 If objGraph.SelectedFiles.Contains(CheckedListSelectedFiles.Items(idx).ToString) Then
                     CheckedListSelectedFiles.SetItemChecked(idx, True)
                 End If
@@ -318,7 +318,7 @@ Public Class FormGraphWizard
             ' This loads the re-checked files into the graph and rebuilds the series list from
             ' them, every series checked; then only the saved ones stay checked.
             ShowStep(WizardStep.Setup)
-            For idx = 0 To CInt(CheckedListSelectedSeries.Items.Count - 1)
+            For idx = 0 To CheckedListSelectedSeries.Items.Count - 1
                 CheckedListSelectedSeries.SetItemChecked(idx, objGraph.SelectedSeries.Contains(CheckedListSelectedSeries.Items(idx).ToString))
             Next
 

@@ -109,7 +109,6 @@ Partial Public Class FormMain
         AddHandler objChild.Closed, AddressOf ChildFormClosed
     End Sub
     Public Sub showHelp()
-        Dim proc As New System.Diagnostics.Process
         ' The path is plain concatenation, so RegHomePath needs a trailing separator. Locale
         ' "da-DK" gives "manual.da-DK.pdf".
         ' Mono cannot open a document by itself, so the desktop's xdg-open opens it.
@@ -179,7 +178,6 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub MenuItemUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemUpdates.Click
-        Dim proc As New System.Diagnostics.Process
         System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-downloads.example/SoundLog/Downloads.htm")
     End Sub
 End Class

@@ -82,7 +82,6 @@ Public Class Graph
     Public ReadOnly Property GraphName() As String
         Get
             Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(FormMain.SoundLog.RegLocale)
-            Dim buffer As String
             Dim resMan As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormGraph))
 
             Select Case intGraphType
@@ -156,9 +155,8 @@ Public Class Graph
                             End If
                     End Select
             End Select
-            ' This is reached only for a type or zoom outside the enums. buffer is never assigned,
-            ' so the result is Nothing.
-            Return buffer
+            ' This is reached only for a type or zoom outside the enums.
+            Return Nothing
         End Get
     End Property
     ''' <summary>
@@ -479,7 +477,7 @@ Public Class Graph
                     ' VB evaluates the arguments left to right, so the reads follow the file
                     ' order: a string, two dates parsed with the app's DateTimeFormat, an integer,
                     ' then one line of ';'-separated values.
-                    objDatalog = New DataLog(CType(inStream.ReadLine, String), DateTime.Parse(CType(inStream.ReadLine, String), FormMain.SoundLog.DateTimeFormat), DateTime.Parse(CType(inStream.ReadLine, String), FormMain.SoundLog.DateTimeFormat), CType(inStream.ReadLine, Integer))
+                    objDatalog = New DataLog(inStream.ReadLine, DateTime.Parse(inStream.ReadLine, FormMain.SoundLog.DateTimeFormat), DateTime.Parse(inStream.ReadLine, FormMain.SoundLog.DateTimeFormat), CType(inStream.ReadLine, Integer))
                     objDatalog.LoadValues(inStream.ReadLine.Split(";"c))
                     objDataLogFiles.Add(objDatalog)
                 End While
@@ -489,7 +487,7 @@ Public Class Graph
                 While inStream.ReadLine = "[GraphSerie]"
                     ' The entry is two strings, the zoom level and graph type as numbers, and the
                     ' start date, followed by an x line and a y line, both ';'-separated.
-                    objGraphSerie = New GraphSerie(CType(inStream.ReadLine, String), CType(inStream.ReadLine, String), CType(inStream.ReadLine, ZoomLevel), CType(inStream.ReadLine, GraphType), DateTime.Parse(CType(inStream.ReadLine, String), FormMain.SoundLog.DateTimeFormat))
+                    objGraphSerie = New GraphSerie(inStream.ReadLine, inStream.ReadLine, CType(inStream.ReadLine, ZoomLevel), CType(inStream.ReadLine, GraphType), DateTime.Parse(inStream.ReadLine, FormMain.SoundLog.DateTimeFormat))
                     objGraphSerie.LoadXValues(inStream.ReadLine.Split(";"c))
                     objGraphSerie.LoadYValues(inStream.ReadLine.Split(";"c))
                     objGraphSeries.Add(objGraphSerie)

@@ -33,7 +33,7 @@ Public Class GraphDate
                 ' DayOfWeek numbers Sunday as 0, so (day + 6) Mod 7 is the number of days since
                 ' Monday. Example: Wednesday (3) gives 2, so this steps back to Monday, and the
                 ' next line moves to the Monday before that.
-                trunc = dateDate.Date.AddDays(((dateDate.DayOfWeek.GetHashCode + 6) Mod 7) * -1)
+                trunc = dateDate.Date.AddDays(((CInt(dateDate.DayOfWeek) + 6) Mod 7) * -1)
                 trunc = trunc.AddDays(-7)
                 Exit Function
         End Select
@@ -53,11 +53,11 @@ Public Class GraphDate
                 Exit Function
 
             Case Graph.ZoomLevel.Days
-                firstInterval = dateDate.Date.AddDays(((dateDate.DayOfWeek.GetHashCode + 6) Mod 7) * -1)
+                firstInterval = dateDate.Date.AddDays(((CInt(dateDate.DayOfWeek) + 6) Mod 7) * -1)
                 Exit Function
 
             Case Graph.ZoomLevel.Weeks
-                firstInterval = dateDate.Date.AddDays(((dateDate.DayOfWeek.GetHashCode + 6) Mod 7) * -1)
+                firstInterval = dateDate.Date.AddDays(((CInt(dateDate.DayOfWeek) + 6) Mod 7) * -1)
                 Exit Function
         End Select
 
@@ -108,11 +108,11 @@ Public Class GraphDate
             Case Graph.ZoomLevel.Days
                 ' Seven minus the days since Monday lands on the next Monday. Example: Wednesday
                 ' gives 7 - 2 = 5 days ahead.
-                lastInterval = dateDate.Date.AddDays(7 - ((dateDate.DayOfWeek.GetHashCode + 6) Mod 7))
+                lastInterval = dateDate.Date.AddDays(7 - ((CInt(dateDate.DayOfWeek) + 6) Mod 7))
                 Exit Function
 
             Case Graph.ZoomLevel.Weeks
-                lastInterval = dateDate.Date.AddDays(7 - ((dateDate.DayOfWeek.GetHashCode + 6) Mod 7))
+                lastInterval = dateDate.Date.AddDays(7 - ((CInt(dateDate.DayOfWeek) + 6) Mod 7))
                 Exit Function
         End Select
 

@@ -256,7 +256,7 @@ Public Class GraphSerie
 
             ' Without splitting, the serie boundary is put one day past the last reading. The loop
             ' then never reaches the branch that starts a new serie, and one serie is returned.
-            startOfNextSerie.graphDate = CDate(Me.arrXSerie(Me.arrXSerie.Length - 1)).AddDays(1)
+            startOfNextSerie.graphDate = Me.arrXSerie(Me.arrXSerie.Length - 1).AddDays(1)
         End If
 
         tempValue.clear()
@@ -319,7 +319,7 @@ Public Class GraphSerie
         retXSerie.CopyTo(newSerie.xSerie)
         retGraphSerieList.Add(newSerie)
 
-        Return CType(retGraphSerieList, ArrayList)
+        Return retGraphSerieList
     End Function
 
     Public Overrides Function toString() As String
@@ -335,7 +335,7 @@ Public Class GraphSerie
     Public Function getString() As String
         Dim sb As New StringBuilder
         sb.Capacity = 256000
-        Dim i As Int64
+        Dim i As Integer
 
         sb.Append("[GraphSerie]")
         sb.Append(ControlChars.NewLine)
@@ -357,7 +357,7 @@ Public Class GraphSerie
 
         'xSerie
         For i = 0 To Me.arrXSerie.Length - 1
-            sb.Append(Me.arrXSerie(CInt(i)).ToString(FormMain.SoundLog.DateTimeFormat))
+            sb.Append(Me.arrXSerie(i).ToString(FormMain.SoundLog.DateTimeFormat))
             sb.Append(";")
         Next
         sb.Remove(sb.Length - ";".Length, ";".Length) 'remove last ;
@@ -368,7 +368,7 @@ Public Class GraphSerie
         For i = 0 To Me.arrYSerie.Length - 1
             ' Uses the current culture, as does Convert.ToSingle in LoadYValues, so saving and
             ' loading need the same culture.
-            sb.Append(Me.arrYSerie(CInt(i)).ToString)
+            sb.Append(Me.arrYSerie(i).ToString)
             sb.Append(";")
         Next
         sb.Remove(sb.Length - ";".Length, ";".Length) 'remove last ;

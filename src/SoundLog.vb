@@ -265,7 +265,7 @@ Public Class SoundLog
 				' Create
 				objFilter = objFilterHoursKey.CreateSubKey(i.ToString())
 				' Save data
-				objFilter.SetValue(SLSYS_KEY_WEEKDAY, Value(i).DayOfWeek.GetHashCode())
+				objFilter.SetValue(SLSYS_KEY_WEEKDAY, CInt(Value(i).DayOfWeek))
 				' Only the hour is kept; minutes are dropped.
 				objFilter.SetValue(SLSYS_KEY_FROMTIME, Value(i).FromTime.Hour * 100)
 				objFilter.SetValue(SLSYS_KEY_TOTIME, Value(i).ToTime.Hour * 100)

@@ -23,8 +23,7 @@ Public Class Value
 		Me.dValue += value
 	End Sub
 	Overridable Function calc() As Single
-		Dim calcValue As Single = 0
-		Return calcValue
+		Return 0
 	End Function
 
 End Class
@@ -77,7 +76,7 @@ Public Class back
 		arrValue.Sort()
 		' 5th percentile from the low end: 100 values give index 5. Math.Round sends halves to
 		' even, so 10 values give index 0 and 30 give 2. At least one value must be added.
-		iIndex = System.Convert.ToSingle(Math.Round((arrValue.Count * 0.05)))
+		iIndex = Math.Round(arrValue.Count * 0.05)
 		Return (CType(arrValue(iIndex), System.Single))
 	End Function
 End Class
