@@ -1,5 +1,5 @@
 #Region "Imports"
-Imports System.io
+Imports System.IO
 Imports System.Text
 Imports System.Threading
 
@@ -382,8 +382,8 @@ Public Class Graph
     Public Function toString() As String
         Dim intIndex As Long
         Dim buffer As StringBuilder = New StringBuilder
-        buffer.Capacity = 256000
-        buffer.Append("[Graph]")
+        buffer.Capacity = SoundLog.MAX_CAPACITY
+        buffer.Append(SoundLog.HEADER_GRAPH)
         buffer.Append(vbCrLf)
         buffer.Append(strName)
         buffer.Append(vbCrLf)
@@ -403,7 +403,7 @@ Public Class Graph
         buffer.Append(vbCrLf)
 
         For intIndex = 0 To objSelectedFiles.Count - 1
-            buffer.Append("[SelectedFiles]")
+            buffer.Append(SoundLog.HEADER_SELECTED_FILES)
             buffer.Append(vbCrLf)
             buffer.Append(objSelectedFiles.Item(intIndex).ToString())
             buffer.Append(vbCrLf)
@@ -417,7 +417,7 @@ Public Class Graph
         Next
         buffer.Append(vbCrLf)
         For intIndex = 0 To objSelectedSeries.Count - 1
-            buffer.Append("[SelectedSeries]")
+            buffer.Append(SoundLog.HEADER_SELECTED_SERIES)
             buffer.Append(vbCrLf)
             buffer.Append(objSelectedSeries.Item(intIndex).ToString())
             buffer.Append(vbCrLf)
@@ -458,7 +458,7 @@ Public Class Graph
             ' ReadLine returns Nothing at end of file, which never equals the marker, so an empty
             ' file ends up as FormatError. A file cut short later makes a .Split call on Nothing,
             ' which lands in the NullReferenceException handler as NotFoundError.
-            If inStream.ReadLine = "[Graph]" Then
+            If inStream.ReadLine = SoundLog.HEADER_GRAPH Then
                 strName = inStream.ReadLine()
                 intZoomLevel = CType(inStream.ReadLine, ZoomLevel)
                 intGraphType = CType(inStream.ReadLine, GraphType)
@@ -470,10 +470,10 @@ Public Class Graph
                 boCompareDays = inStream.ReadLine()
                 boCompareWeeks = inStream.ReadLine()
 
-                While inStream.ReadLine = "[SelectedFiles]"
+                While inStream.ReadLine = SoundLog.HEADER_SELECTED_FILES
                     SelectedFiles.Add(inStream.ReadLine.ToString)
                 End While
-                While inStream.ReadLine = "[DataLog]"
+                While inStream.ReadLine = SoundLog.HEADER_DATALOG
                     ' VB evaluates the arguments left to right, so the reads follow the file
                     ' order: a string, two dates parsed with the app's DateTimeFormat, an integer,
                     ' then one line of ';'-separated values.
@@ -481,10 +481,10 @@ Public Class Graph
                     objDatalog.LoadValues(inStream.ReadLine.Split(";"c))
                     objDataLogFiles.Add(objDatalog)
                 End While
-                While inStream.ReadLine = "[SelectedSeries]"
+                While inStream.ReadLine = SoundLog.HEADER_SELECTED_SERIES
                     SelectedSeries.Add(inStream.ReadLine.ToString)
                 End While
-                While inStream.ReadLine = "[GraphSerie]"
+                While inStream.ReadLine = SoundLog.HEADER_GRAPHSERIE
                     ' The entry is two strings, the zoom level and graph type as numbers, and the
                     ' start date, followed by an x line and a y line, both ';'-separated.
                     objGraphSerie = New GraphSerie(inStream.ReadLine, inStream.ReadLine, CType(inStream.ReadLine, ZoomLevel), CType(inStream.ReadLine, GraphType), DateTime.Parse(inStream.ReadLine, FormMain.SoundLog.DateTimeFormat))
@@ -493,7 +493,7 @@ Public Class Graph
                     objGraphSeries.Add(objGraphSerie)
                 End While
 
-                If inStream.ReadLine = "[GraphFilter]" Then
+                If inStream.ReadLine = SoundLog.HEADER_GRAPH_FILTER Then
                     ' The local shadows the field and is stored only after all four lines parse.
                     ' On failure the constructor's registry defaults stay in place.
                     objGraphFilter = New GraphFilter

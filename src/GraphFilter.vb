@@ -61,7 +61,7 @@ Public Class GraphFilter
     Public Function toString() As String
 
         Dim strBuild As New System.Text.StringBuilder
-        strBuild.Append("[GraphFilter]")
+        strBuild.Append(SoundLog.HEADER_GRAPH_FILTER)
         strBuild.Append(vbCrLf)
         strBuild.Append(bFullHourSet.ToString())
         strBuild.Append(vbCrLf)

@@ -323,7 +323,7 @@ Public Class GraphSerie
     End Function
 
     Public Overrides Function toString() As String
-        Return strName & " (" & dateStart.ToString("dd.MM.yyyy HH:mm") & _
+        Return strName & " (" & dateStart.ToString(SoundLog.DATE_FORMAT) & _
                          ") " & strReference & " dB(A)"
     End Function
 
@@ -334,10 +334,10 @@ Public Class GraphSerie
     ''' </summary>
     Public Function getString() As String
         Dim sb As New StringBuilder
-        sb.Capacity = 256000
+        sb.Capacity = SoundLog.MAX_CAPACITY
         Dim i As Integer
 
-        sb.Append("[GraphSerie]")
+        sb.Append(SoundLog.HEADER_GRAPHSERIE)
         sb.Append(ControlChars.NewLine)
 
         sb.Append(Me.strName)
