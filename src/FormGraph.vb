@@ -443,7 +443,6 @@ Partial Public Class FormGraph
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FormGraph))
 
         MenuItem1.Text = resources.GetString("MenuItem1.Text")
-        MenuItem1.Text = resources.GetString("MenuItem1.Text")
         MenuItemSave.Text = resources.GetString("MenuItemSave.Text")
         MenuItemClose.Text = resources.GetString("MenuItemClose.Text")
         MenuItemShowPrint.Text = resources.GetString("MenuItemShowPrint.Text")

@@ -341,7 +341,7 @@ Public Class FormGraphWizard
         f.ShowDialog()
     End Sub
 
-    Private Sub ButtonDir_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDir.Click
+    Private Sub ButtonDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDir.Click
         Dim selDir As New BrowseForFoldersDialog
         ' The folder dialog opens at the current folder. On OK the file list is rebuilt for the
         ' new folder.

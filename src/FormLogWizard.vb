@@ -35,7 +35,7 @@ Public Class FormLogWizard
 
         Select Case nextStep
             Case WizardStep.Load
-                'When the DataLoaded is ena-blened, it is possible to move on to the next screen
+                'When DataLoaded is set, it is possible to move on to the next screen
                 If DataLoaded = True Then
                     ButtonNext1.Enabled = True
                     ButtonLoad.Enabled = False
